@@ -6,8 +6,6 @@ Imports MySql.Data.MySqlClient
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    ' 32비트의 최솟값 -2147483648
-    Private Const TwosComplement32Mask As Long = &H100000000 '=4294967296 
 
     'DB 출력 쿼리 변수
 
@@ -409,13 +407,13 @@ FUNC_END:
         Dim CurrentMode As Short = FormSetting.SelectModeType
 
         Select Case CurrentMode
-            Case FormSetting.ModeType.DualSonicModel
+            Case ModeList.DUALSONIC
                 DUALSONIC_ReadFunc()
             ' Every mode listed here shares the rdsconf1 read path. Unlisted modes only show the
             ' message.
-            Case FormSetting.ModeType.MaximumModel, FormSetting.ModeType.SpectrofluorometerModel,
-                 FormSetting.ModeType.TltConfModel, FormSetting.ModeType.SpectrofluorometerUsbModel,
-                 FormSetting.ModeType.MaximumTitModel
+            Case ModeList.MAXIMUM, ModeList.ALTO,
+                 ModeList.EFFECT, ModeList.LOW_PROD,
+                 ModeList.LDM
                 MAXIMUM_ReadFunc()
             Case Else
                 MsgBox("잘못된 경로입니다.", MsgBoxStyle.Critical, FormName)
@@ -947,11 +945,11 @@ FUNC_END:
         Dim CurrentMode As Short = FormSetting.SelectModeType
 
         Select Case CurrentMode
-            Case FormSetting.ModeType.DualSonicModel
+            Case ModeList.DUALSONIC
                 DUALSONIC_AreaReadFunc()
-            Case FormSetting.ModeType.MaximumModel, FormSetting.ModeType.SpectrofluorometerModel,
-                 FormSetting.ModeType.TltConfModel, FormSetting.ModeType.SpectrofluorometerUsbModel,
-                 FormSetting.ModeType.MaximumTitModel
+            Case ModeList.MAXIMUM, ModeList.ALTO,
+                 ModeList.EFFECT, ModeList.LOW_PROD,
+                 ModeList.LDM
                 MAXIMUM_AreaReadFunc()
             Case Else
                 MsgBox("잘못된 경로입니다.", MsgBoxStyle.Critical, FormName)

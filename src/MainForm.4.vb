@@ -9,7 +9,10 @@ Partial Public Class MainForm
         Dim ReturnResult As Short = 0
         Try
 
-            FPWrtieStart()
+            If (FPWrtieStart()) Then
+                ReturnResult = ErrorList.LimitCheckError
+                GoTo ErrorCheck
+            End If
 
             'Dualsonic Freq
             tmpCmdMessage = "cartfreq"
@@ -74,7 +77,10 @@ ExitFunc:
         Dim ReturnResult As Short = 0
         Try
 
-            FPWrtieStart()
+            If (FPWrtieStart()) Then
+                ReturnResult = ErrorList.LimitCheckError
+                GoTo ErrorCheck
+            End If
 
             ' Models that do not use HIFU are reported as "not applicable" in green and never
             ' reach the device. FPWrtieStart has already run by this point.
@@ -250,12 +256,12 @@ ExitFunc:
 #Region "모터 값 읽기 (Read Button)"
     Private Sub btnMtRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMtRead.Click
         Select Case FormSetting.SelectModeType
-            Case ModeType.DUALSONIC1500하이푸 : DUALSONIC_MtRead()
-            Case ModeType.MAXIMUM1500하이푸, ModeType.MAXIMUM1000하이푸 : MAXIMUM_MtRead()
+            Case ModeList.DUALSONIC : DUALSONIC_MtRead()
+            Case ModeList.MAXIMUM, ModeList.EFFECT : MAXIMUM_MtRead()
             ' For this model a motor read marks the front-panel status box, not the motor box, as
             ' an error. IR250 models return without any message.
-            Case ModeType.MAXIMUM3000리프팅 : txbFPBox.Text = "ERROR" : txbFPBox.BackColor = Color.Red : txbFPBox.Refresh()
-            Case ModeType.IR250아파트_OEM, ModeType.IR250아파트 : Exit Sub
+            Case ModeList.ALTO : txbFPBox.Text = "ERROR" : txbFPBox.BackColor = Color.Red : txbFPBox.Refresh()
+            Case ModeList.LOW_PROD, ModeList.LDM : Exit Sub
             Case Else : MsgBox("잘못된 경로입니다.", MsgBoxStyle.Critical, FormName)
         End Select
     End Sub
@@ -361,11 +367,11 @@ ExitFunc:
 #Region "모터 값 쓰기 (Set Button)"
     Private Sub btnMtWrite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMtWrite.Click
         Select Case FormSetting.SelectModeType
-            Case ModeType.DUALSONIC1500하이푸 : DUALSONIC_MtWrite()
-            Case ModeType.MAXIMUM1500하이푸, ModeType.MAXIMUM1000하이푸 : MAXIMUM_MtWrite()
+            Case ModeList.DUALSONIC : DUALSONIC_MtWrite()
+            Case ModeList.MAXIMUM, ModeList.EFFECT : MAXIMUM_MtWrite()
             ' The motor write does nothing for this model. IR250 models are not listed, so they
             ' fall through to the "wrong path" message.
-            Case ModeType.MAXIMUM3000리프팅 : Exit Sub
+            Case ModeList.ALTO : Exit Sub
             Case Else : MsgBox("잘못된 경로입니다.", MsgBoxStyle.Critical, FormName)
         End Select
     End Sub
@@ -506,11 +512,11 @@ ExitFunc:
 #Region "샷 수 읽기 (Read Button)"
     Private Sub btnShRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShRead.Click
         Select Case FormSetting.SelectModeType
-            Case ModeType.DUALSONIC1500하이푸 : DUALSONIC_ShotRead()
-            Case ModeType.MAXIMUM1500하이푸, ModeType.MAXIMUM1000하이푸, ModeType.IR250아파트_OEM, ModeType.IR250아파트 : MAXIMUM_ShotRead()
+            Case ModeList.DUALSONIC : DUALSONIC_ShotRead()
+            Case ModeList.MAXIMUM, ModeList.EFFECT, ModeList.LOW_PROD, ModeList.LDM : MAXIMUM_ShotRead()
             ' For this model a shot read marks the front-panel status box as an error. The write
             ' handler below simply returns.
-            Case ModeType.MAXIMUM3000리프팅 : txbFPBox.Text = "ERROR" : txbFPBox.BackColor = Color.Red : txbFPBox.Refresh()
+            Case ModeList.ALTO : txbFPBox.Text = "ERROR" : txbFPBox.BackColor = Color.Red : txbFPBox.Refresh()
             Case Else : MsgBox("잘못된 경로입니다.", MsgBoxStyle.Critical, FormName)
         End Select
     End Sub
@@ -637,9 +643,9 @@ ExitFunc:
 #Region "샷 수 쓰기 (Set Button)"
     Private Sub btnShWrite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShWrite.Click
         Select Case FormSetting.SelectModeType
-            Case ModeType.DUALSONIC1500하이푸 : DUALSONIC_ShotWrite()
-            Case ModeType.MAXIMUM1500하이푸, ModeType.MAXIMUM1000하이푸, ModeType.IR250아파트_OEM, ModeType.IR250아파트 : MAXIMUM_ShotWrtie()
-            Case ModeType.MAXIMUM3000리프팅 : Exit Sub
+            Case ModeList.DUALSONIC : DUALSONIC_ShotWrite()
+            Case ModeList.MAXIMUM, ModeList.EFFECT, ModeList.LOW_PROD, ModeList.LDM : MAXIMUM_ShotWrtie()
+            Case ModeList.ALTO : Exit Sub
             Case Else : MsgBox("잘못된 경로입니다.", MsgBoxStyle.Critical, FormName)
         End Select
     End Sub

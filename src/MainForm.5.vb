@@ -11,7 +11,10 @@ Partial Public Class MainForm
 
         Try
 
-            ShotWriteStart()
+            If ShotWriteStart() Then
+                errCode = -5
+                GoTo ErrorPart
+            End If
 
             ' Val compares the numbers, not the strings, so "99" against "100" passes. An empty
             ' box counts as 0.

@@ -1,7 +1,6 @@
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Const FormName = "WELNODEX Product Manager Ver 3.0.2"
 
 #Region "Maximum Plus and Pro Use Method Code"
 

@@ -10,6 +10,7 @@ Partial Public Class MainForm
     ''' success.
     ''' </summary>
     Private Enum ErrorList
+        LimitCheckError = -6
         DataError = -5
         DBError = -4
         ResultError = -3

@@ -28,6 +28,14 @@ Partial Public Class MainForm
         ckbDBUse.Checked = True
     End Sub
 
+    ''' <summary>
+    ''' The default model shows the usage view, and the bottom panel waits for a port to open.
+    ''' </summary>
+    Private Sub StartTop()
+        rdbUseTime.Checked = True
+        pnBottom.Enabled = False
+    End Sub
+
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call StartForm()
         Call StartTop()

@@ -27,7 +27,7 @@ Module MySqlMoudule
 
 
     ' DB 서버정보 기입 : ip, db명, db사용자, db비번
-    Private Conn As String = "Server=" & LocalHostIP &
+    Private Conn As String = "Server=" & Configuration.ConfigurationManager.AppSettings("DBServer") &
                              ";DataBase=" & DataBaseName &
                              ";user=" & UserName &
                              ";password=" & UserPasswrod & ";"
