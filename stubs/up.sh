@@ -7,7 +7,7 @@ set -e
 top=$(cd "$(dirname "${BASH_SOURCE[0]}")/.." && pwd)
 bin=$top/stubs/bin
 need=
-for package in mono-complete mariadb-server xvfb xauth socat gcc; do
+for package in mono-complete mariadb-server xvfb xauth socat gcc fonts-nanum; do
   dpkg -s $package >/dev/null 2>&1 || need="$need $package"
 done
 if [ -n "$need" ]; then
