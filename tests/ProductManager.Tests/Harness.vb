@@ -40,12 +40,19 @@ Public Module Harness
     ''' Clicks the button as a user does (it must be shown and enabled), with the messages of this
     ''' click alone in Messages.
     ''' </summary>
-    Public Sub Click(button As Button)
+    Public Sub Click(button As Object)
         Messages.Clear()
         Assert.That(button.CanSelect, button.Name & " cannot be clicked")
         button.PerformClick()
         Application.DoEvents()
     End Sub
+
+    ''' <summary>
+    ''' The texts of the day, hour, minute and second boxes named prefix &amp; "Day" and so on.
+    ''' </summary>
+    Public Function Times(prefix As String) As String()
+        Return {"Day", "Hour", "Min", "Sec"}.Select(Function(part) Window.Controls.Find(prefix & part, True)(0).Text).ToArray()
+    End Function
 
     Public Sub ChooseModel(name As String)
         With Window.comboBoxModel
