@@ -7,19 +7,25 @@
 Module DeviceStandIn
 
     ''' <summary>
-    ''' The device's memory, by command name; a read/write pair such as rdstconf and wrstconf shares
-    ''' the name without its "rd"/"wr". The starting values let every read pass on a fresh device.
+    ''' The device's memory, by the name of the command that reads it. The starting values let
+    ''' every read pass on a fresh device.
     ''' </summary>
     Private ReadOnly Stored As New Dictionary(Of String, String) From {
         {"cartmanu", "jomt"}, {"ctmodel", "31"}, {"carttype", "1"}, {"cartsn", "2501110001"},
         {"ctabroad", "82"}, {"ctagency", "0"}, {"cartfreq", "6950"}, {"ctpower", "25"},
         {"frontsen", "0"}, {"rshotcnt", "1000"}, {"tshotcnt", "15000"},
-        {"stconf", "jomt,2501110001,30,82,0"}, {"stinfo", "90061000,3600000,12,3,0"},
-        {"sconf1", "jomt,2501110001,M1,82,0"}, {"settdsn", "GF24112001"}, {"setldmsn", "LD24112001"},
+        {"rdstconf", "jomt,2501110001,30,82,0"}, {"rdstinfo", "90061000,3600000,12,3,0"},
+        {"rdsconf1", "jomt,2501110001,M1,82,0"}, {"settdsn", "GF24112001"}, {"setldmsn", "LD24112001"},
         {"settdcnf", "6950,0"}, {"setldmcnf", "6900,7000,7100,0,0,0"}, {"setmotor", "0,0,0,0,0"},
         {"shotconf", "1000"}, {"dsfwver", "1.0.3"},
-        {"sinfo4", "90061000,0,3600000,1800000,7200000,5400000,3723000"}, {"sinfo5", "1234,2,0,0,0"},
-        {"sinfo7", "0,0,0,7200000,3600000"}, {"sinfo8", "5400000,1800000,0,0,0"}}
+        {"rdsinfo4", "90061000,0,3600000,1800000,7200000,5400000,3723000"}, {"rdsinfo5", "1234,2,0,0,0"},
+        {"rdsinfo7", "0,0,0,7200000,3600000"}, {"rdsinfo8", "5400000,1800000,0,0,0"}}
+
+    ''' <summary>
+    ''' The write commands named apart from their read, by the read whose value they set.
+    ''' </summary>
+    Private ReadOnly WriteOf As New Dictionary(Of String, String) From {
+        {"wrstconf", "rdstconf"}, {"wrstinfo", "rdstinfo"}, {"wrsconf1", "rdsconf1"}, {"wrsinfo4", "rdsinfo4"}}
 
     ''' <summary>
     ''' Writes answered with the values they stored; every other write is answered "success".
@@ -43,7 +49,7 @@ Module DeviceStandIn
     ''' The reply to one command line such as "[sbcartsn 2503234001]", or Nothing for a line the
     ''' device does not know.
     ''' </summary>
-    Public Function Answer(line As String) As String
+    Private Function Answer(line As String) As String
         Dim body As String = line.Trim().TrimStart("["c).TrimEnd("]"c)
         Dim space As Integer = body.IndexOf(" "c)
         Dim name As String = If(space < 0, body, body.Substring(0, space))
@@ -54,16 +60,18 @@ Module DeviceStandIn
             Case "cartauth", "mainauth"
                 Return Reply(name, "success")
             Case "resetinf"
-                Stored("sconf1") = String.Empty
+                Stored("rdsconf1") = String.Empty
                 Stored("settdcnf") = "0,0"
                 Stored("setldmcnf") = "0,0,0,0,0,0"
                 Stored("shotconf") = "0"
                 Return Reply(name, "ok")
         End Select
 
-        Dim key As String = If(name.StartsWith("rd") Or name.StartsWith("wr"), name.Substring(2), name)
+        Dim key As String = If(WriteOf.ContainsKey(name), WriteOf(name), name)
         If Not Stored.ContainsKey(key) Then Return Nothing
-        If values = String.Empty Or name.StartsWith("rd") Then Return Reply(name, Stored(key))
+        If key = name And (values = String.Empty Or name.StartsWith("rd") Or name = "dsfwver") Then
+            Return Reply(name, Stored(key))
+        End If
 
         ' The five-field record keeps its factory code in lower case, as its echo shows.
         If name = "wrsconf1" AndAlso values.Split(","c).Length = 5 Then
