@@ -223,6 +223,18 @@ Public Class CartridgeTests
             Assert.AreEqual("1200", Window.txbShot.Text, model)
         Next
         Assert.AreEqual("1200", DbValue("SELECT Ct_Remain_ShotCnt " & CartridgeRow))
+
+        ' The LDM layout lays the frequency/power groups over the shot group, so there the
+        ' buttons' Click is raised without a mouse, as read-all runs the read.
+        ChooseModel("LDM")
+        Dim raiseClick = Sub(button As Button) GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(button, {EventArgs.Empty})
+        Window.txbShot.Text = "1300"
+        raiseClick(Window.btnShWrite)
+        Assert.AreEqual("SUCCESS", Window.txbShotBox.Text)
+        Window.txbShot.Text = String.Empty
+        raiseClick(Window.btnShRead)
+        Assert.AreEqual("1300", Window.txbShot.Text)
+        Assert.AreEqual("1300", DbValue("SELECT Ct_Remain_ShotCnt " & LdmRow))
     End Sub
 
     <Test>
