@@ -149,7 +149,7 @@ ExitFunc:
         Dim ReturnResult As Short = 0
         Try
 
-            ' Here a True result from FPWrtieStart aborts with LimitCheckError before anything is
+            ' A True result from FPWrtieStart aborts with LimitCheckError before anything is
             ' sent.
             If (FPWrtieStart()) Then
                 ReturnResult = ErrorList.LimitCheckError
