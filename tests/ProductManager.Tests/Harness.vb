@@ -1,5 +1,3 @@
-Imports System.Reflection
-Imports System.Threading
 Imports MySql.Data.MySqlClient
 
 <Assembly: Apartment(ApartmentState.STA)>
