@@ -25,8 +25,9 @@ Public Class SerialLinkTests
 
     <Test>
     Public Sub FirmwareReadShowsTheDeviceVersion()
+        ' MAXIMUM and LDM are read the same way in the read-all test.
         OpenPort()
-        For Each model In {"DUALSONIC", "MAXIMUM", "EFFECT", "LOW PROD", "LDM"}
+        For Each model In {"DUALSONIC", "EFFECT", "LOW PROD"}
             ChooseModel(model)
             Click(Window.btnwrite)
             Assert.AreEqual("1.0.3", Window.txbFwVersion.Text, model)
