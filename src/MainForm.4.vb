@@ -469,9 +469,8 @@ ExitFunc:
                     ReturnResult = -2
                     GoTo ErrorCheck
                 End If
-                ' The database stores the box text as a quoted string, not the rounded pulse that
-                ' was sent to the device.
-                DBCmd = "UPDATE " & UseCartridgeTbl & " SET Ct_Motor_Lv = '" & MySqlHelper.EscapeString(txbMotor.Text) & "' WHERE PV_SN = '" & MySqlHelper.EscapeString(If(SerialNumber, "")) & "'"
+                ' The database stores the rounded pulse that was sent to the device.
+                DBCmd = "UPDATE " & UseCartridgeTbl & " SET Ct_Motor_Lv = '" & SetPulse & "' WHERE PV_SN = '" & MySqlHelper.EscapeString(If(SerialNumber, "")) & "'"
                 DBCommand(DBCmd)
             End If
 

@@ -137,10 +137,9 @@ QuitPart:
                     GoTo ErrorPart
                 End If
 
-                ' The stored value is the box text as typed, not the Val result sent to the
-                ' device. The row is matched on the serial read back from the device, and
-                ' TDNameDBLoad must have found it above.
-                DBCmd = "UPDATE " + MxUseTbl + " SET Ct_Remain_ShotCnt = '" + MySqlHelper.EscapeString(If(txbShot.Text, String.Empty)) + "' WHERE PV_SN = '" + MySqlHelper.EscapeString(If(PvSn, String.Empty)) + "'"
+                ' The stored value is the Val result sent to the device. The row is matched on
+                ' the serial read back from the device, and TDNameDBLoad must have found it above.
+                DBCmd = "UPDATE " + MxUseTbl + " SET Ct_Remain_ShotCnt = '" + CStr(CInt(Val(txbShot.Text))) + "' WHERE PV_SN = '" + MySqlHelper.EscapeString(If(PvSn, String.Empty)) + "'"
 
                 DBCommand(DBCmd)
             End If
@@ -177,7 +176,7 @@ QuitPart:
         recivedData = PollingReceiveData(1000)
 
         ' Success needs the device to echo back exactly the number sent.
-        If recivedData = ShotData Then
+        If recivedData = CStr(ShotData) Then
             Return 0
         Else
             Return -2

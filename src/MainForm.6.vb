@@ -62,9 +62,11 @@ Partial Public Class MainForm
 
             strTestAll = ShotErrSearch()   'Shot과 Err 측정function 실행
 
-            ' The result of ShotErrSearch is not compared with -1 or -2 here. An error code has no
-            ' comma, so Mid gets a length of -1, raises an exception, and the Catch branch shows
-            ' it as "Error 0".
+            If strTestAll = -1 Or strTestAll = -2 Then
+                IntErrCode = strTestAll
+                GoTo LoadError
+            End If
+
             txbMxAllShot.Text = Mid(strTestAll, 1, InStr(strTestAll, ",", CompareMethod.Binary) - 1)
             ' Drops the shot field and its comma, so the next cut reads the error count, which is
             ' field 2.
@@ -389,6 +391,11 @@ LoadEnd:
 
             strTestAll = ShotErrSearch()   'Shot과 Err 측정function 실행
 
+            If strTestAll = -1 Or strTestAll = -2 Then
+                IntErrCode = strTestAll
+                GoTo LoadError
+            End If
+
             ' Only the shot count, field 1, is shown here. The error count is not used.
             txbMxFcShot.Text = Mid(strTestAll, 1, InStr(strTestAll, ",", CompareMethod.Binary) - 1)
 
@@ -653,6 +660,12 @@ LoadEnd:
             ShortSec = Convert.ToInt16(Math.Truncate((LondSystemTime Mod 60)))
 
             strTestAll = ShotErrSearch()   'Shot과 Err 측정function 실행
+
+            If strTestAll = -1 Or strTestAll = -2 Then
+                IntErrCode = strTestAll
+                GoTo LoadError
+            End If
+
             ' Drops the shot field, so the next cut reads the error count, which is field 2.
             strTestAll = Mid(strTestAll, InStr(strTestAll, ",", CompareMethod.Binary) + 1, strTestAll.Length)       '문자열(String) 자르기(Shot부분 자르기)
             txbALAllErr.Text = Mid(strTestAll, 1, InStr(strTestAll, ",", CompareMethod.Binary) - 1)

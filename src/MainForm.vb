@@ -414,10 +414,11 @@ Partial Public Class MainForm
             ' pnBottom is enabled only when the port opens.
             If OpenSerial(cboComport.SelectedItem) Then
                 pnBottom.Enabled = True
+                btnComport.Text = "닫기"
             End If
-            btnComport.Text = "닫기"
         Else
             If UseSerial_Ch1.IsOpen Then UseSerial_Ch1.Close()
+            pnBottom.Enabled = False
             cboComport.SelectedIndex = -1
             btnComport.Text = "검색"
         End If
@@ -574,7 +575,7 @@ ENDp:
         Try
             Call AuthReady()
 
-            ' Cancelling skips the reset and the database work entirely.
+            ' Cancelling skips the reset and the database work entirely and shows ERROR 0.
             If MsgBox("Flash Data 를 초기화 하시겠습니까?", MsgBoxStyle.Question + vbOKCancel + vbCritical, FormName) = vbOK Then
                 ' With the database option on, the serial number must be read before the reset,
                 ' because it selects the row that ResetDBUpdate clears.
@@ -605,6 +606,8 @@ ENDp:
                         GoTo ERRORp
                     End If
                 End If
+            Else
+                GoTo ERRORp
             End If
             txbAuthBox.Text = "SUCCESS"
             txbAuthBox.BackColor = Color.Green

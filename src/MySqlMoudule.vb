@@ -117,8 +117,9 @@ Module MySqlMoudule
             Database_Use()
             sqlCmd.CommandText = cmdStr
             sqlCmd.Connection = sqlCon
-            ' The connection stays open after this call, and the next DBOpen reuses it.
-            Dim result As String = CStr(sqlCmd.ExecuteScalar())
+            ' The connection stays open after this call, and the next DBOpen reuses it. A NULL value
+            ' gives an empty string.
+            Dim result As String = Convert.ToString(sqlCmd.ExecuteScalar())
             Return result
         Catch ex As Exception
             MsgBox("MySQL Command Error:" & vbCrLf & Err.Description)
@@ -162,8 +163,8 @@ Module MySqlMoudule
 
                 For i = 0 To field_cnt - 1
                     type = sqlData.GetDataTypeName(i)
-                    ' DATE columns are read with GetDateTime.
-                    If type = "DATE" Then
+                    ' DATE columns are read with GetDateTime, which cannot read a NULL.
+                    If type = "DATE" AndAlso Not sqlData.IsDBNull(i) Then
                         dbread = sqlData.GetDateTime(i)
                     Else
                         dbread = sqlData.GetValue(i)

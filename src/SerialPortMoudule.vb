@@ -245,10 +245,10 @@ Module SerialPortMoudule
 
                         ElseIf InStr(cmdMessage, "]") <> 0 Then
 
-                            ' cmdMessage is not shortened here, so every later pass repeats this
-                            ' step. Slots after the last value get a copy of it: "[rdtemp 25,30]"
-                            ' also sets slots 3..7 to "30".
+                            ' The last value ends the loop, so the slots after it stay Nothing and
+                            ' the joins below turn them into empty text.
                             countOfValue(i) = Mid(cmdMessage, 1, InStr(cmdMessage, "]") - 1)
+                            Exit For
 
                         Else
                             ' Without "," or "]" the remaining slots stay Nothing, and the joins

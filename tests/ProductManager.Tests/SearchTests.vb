@@ -53,6 +53,16 @@ Public Class SearchTests
     End Sub
 
     <Test>
+    Public Sub DatabaseNullsAreReadAsEmptyText()
+        Window.Refresh()
+        Messages.Clear()
+        Assert.AreEqual(2, DBQueryReader("SELECT PV_SN, CAST(NULL AS DATE) FROM telranorTesterDB.telranorNonTDTbl LIMIT 1"))
+        Assert.AreEqual({"NT24112001", ""}, sqlDataQuery)
+        Assert.AreEqual("", DBQueryScalar("SELECT NULL"))
+        CollectionAssert.IsEmpty(Messages)
+    End Sub
+
+    <Test>
     Public Sub ResetSetsEveryResultFieldToADash()
         ChooseModel("LDM")
         Search("LD24112002")

@@ -7,6 +7,7 @@ Public Class SerialLinkTests
         Click(Window.btnComport)
         Assert.AreEqual("검색", Window.btnComport.Text)
         Assert.IsFalse(UseSerial_Ch1.IsOpen)
+        Assert.IsFalse(Window.pnBottom.Enabled)
 
         Click(Window.btnComport)
         Assert.AreEqual("연결", Window.btnComport.Text)
@@ -33,16 +34,6 @@ Public Class SerialLinkTests
             Assert.AreEqual("1.0.3", Window.txbFwVersion.Text, model)
             Assert.AreEqual("SUCCESS", Window.txbFwBox.Text, model)
         Next
-    End Sub
-
-    <Test>
-    Public Sub FirmwareReadOnAClosedPortFailsToSend()
-        OpenPort()
-        ChooseModel("MAXIMUM")
-        Click(Window.btnComport)
-        Click(Window.btnwrite)
-        CollectionAssert.Contains(Messages, "통신 포트가 열리지 않았습니다.")
-        Assert.AreEqual("ERROR-1", Window.txbFwBox.Text)
     End Sub
 
 End Class
