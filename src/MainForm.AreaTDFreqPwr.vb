@@ -86,9 +86,9 @@ ErrorHandler:
     Private Sub btnArWrite_Click(sender As Object, e As EventArgs) Handles btnArWrite.Click
 
         Select Case FormSetting.SelectModeType
-            Case 0
+            Case ModeList.DUALSONIC
                 Call DUALSONIC_AreaWriteFunc()
-            Case 1, 2, 3, 4, 5
+            Case ModeList.MAXIMUM, ModeList.ALTO, ModeList.EFFECT, ModeList.LOW_PROD, ModeList.LDM
                 Call MAXIMUM_AreaWriteFunc()
             Case Else
                 MsgBox("잘못된 경로입니다.", vbCritical, FormName)
@@ -279,9 +279,9 @@ ErrorHandler:
     Private Sub btnTdRead_Click(sender As Object, e As EventArgs) Handles btnTdRead.Click
 
         Select Case FormSetting.SelectModeType
-            Case 0
+            Case ModeList.DUALSONIC
                 Call DUALSONIC_TDReadFunc()
-            Case 1, 2, 3, 4, 5
+            Case ModeList.MAXIMUM, ModeList.ALTO, ModeList.EFFECT, ModeList.LOW_PROD, ModeList.LDM
                 Call MAXIMUM_TDReadFunc()
             Case Else
                 MsgBox("잘못된 경로입니다.", vbCritical, FormName)
@@ -394,9 +394,9 @@ ErrorHandler:
     Private Sub btnTdWrite_Click(sender As Object, e As EventArgs) Handles btnTdWrite.Click
 
         Select Case FormSetting.SelectModeType
-            Case 0
+            Case ModeList.DUALSONIC
                 Call DUALSONIC_TDWrtieFunc()
-            Case 1, 2, 3, 4, 5
+            Case ModeList.MAXIMUM, ModeList.ALTO, ModeList.EFFECT, ModeList.LOW_PROD, ModeList.LDM
                 Call MAXIMUM_TDWrtieFunc()
             Case Else
                 MsgBox("잘못된 경로입니다.", vbCritical, FormName)
@@ -502,13 +502,13 @@ ErrorHandler:
     Private Sub btnFPRead_Click(sender As Object, e As EventArgs) Handles btnFPRead.Click, btnLDMFPRead.Click
 
         Select Case FormSetting.SelectModeType
-            Case 0
+            Case ModeList.DUALSONIC
                 Call DUALSONIC_FPReadFunc()
-            Case 1, 3, 4
+            Case ModeList.MAXIMUM, ModeList.EFFECT, ModeList.LOW_PROD
                 Call MAXIMUM_FPReadFunc()
-            Case 5
+            Case ModeList.LDM
                 Call LDM_FPReadFunc()
-            Case 2
+            Case ModeList.ALTO
                 txbFPBox.Text = "ERROR"
                 txbFPBox.BackColor = Color.Red
                 txbFPBox.Refresh()
@@ -723,14 +723,14 @@ ErrorHandler:
     Private Sub btnFPWrite_Click(sender As Object, e As EventArgs) Handles btnFPWrite.Click, btnLDMFPWrite.Click
 
         Select Case FormSetting.SelectModeType
-            Case 0
+            Case ModeList.DUALSONIC
                 Call DUALSONIC_FPWriteFunc()
-            Case 1, 3, 4
+            Case ModeList.MAXIMUM, ModeList.EFFECT, ModeList.LOW_PROD
                 Call MAXIMUM_FPWriteFunc()
-            Case 5
+            Case ModeList.LDM
                 Call LDM_FPWriteFunc()
             ' Mode 2 has no frequency and power write, so the click does nothing.
-            Case 2
+            Case ModeList.ALTO
 
             Case Else
                 MsgBox("잘못된 경로입니다.", vbCritical, FormName)

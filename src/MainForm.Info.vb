@@ -404,9 +404,7 @@ FUNC_END:
 
 #Region "Info Read Funciton"
     Private Sub btnIfRead_Click(sender As Object, e As EventArgs) Handles btnIfRead.Click
-        Dim CurrentMode As Short = FormSetting.SelectModeType
-
-        Select Case CurrentMode
+        Select Case FormSetting.SelectModeType
             Case ModeList.DUALSONIC
                 DUALSONIC_ReadFunc()
             ' Every mode listed here shares the rdsconf1 read path. Unlisted modes only show the
@@ -942,9 +940,7 @@ FUNC_END:
 
     Private Sub btnArRead_Click(sender As Object, e As EventArgs) Handles btnArRead.Click
 
-        Dim CurrentMode As Short = FormSetting.SelectModeType
-
-        Select Case CurrentMode
+        Select Case FormSetting.SelectModeType
             Case ModeList.DUALSONIC
                 DUALSONIC_AreaReadFunc()
             Case ModeList.MAXIMUM, ModeList.ALTO,

@@ -227,10 +227,9 @@ LoadEnd:
     Private Sub btnMxAllReset_Click(sender As System.Object, e As System.EventArgs) Handles btnMxAllReset.Click,
         btnMxHfReset.Click, btnMxEtReset.Click
 
-        Dim IntModeType As Short = FormSetting.SelectModeType    '현재 선택한 모드 타입
         ' Mode 1 is the only mode that may reset. Any other mode only shows a message.
-        Select Case IntModeType
-            Case 1    'Maximum Plus, Pro
+        Select Case FormSetting.SelectModeType
+            Case ModeList.MAXIMUM    'Maximum Plus, Pro
                 MAXIMUM_UseResetFunc()
             Case Else
                 MsgBox("잘못된 경로입니다.", MsgBoxStyle.Critical, FormName)
@@ -284,9 +283,8 @@ LoadEnd:
 
     Private Sub btnMxHfRead_Click(sender As System.Object, e As System.EventArgs) Handles btnMxHfRead.Click
 
-        Dim IntModeType As Short = FormSetting.SelectModeType    '현재 선택한 모드 타입
-        Select Case IntModeType
-            Case 1    'Maximum Plus, Pro
+        Select Case FormSetting.SelectModeType
+            Case ModeList.MAXIMUM    'Maximum Plus, Pro
                 MAXIMUM_HF_UseReadFunc()
             Case Else
                 MsgBox("잘못된 경로입니다.", MsgBoxStyle.Critical, FormName)
@@ -424,9 +422,8 @@ LoadEnd:
 
     Private Sub btnMxEtRead_Click(sender As System.Object, e As System.EventArgs) Handles btnMxEtRead.Click
 
-        Dim IntModeType As Short = FormSetting.SelectModeType    '현재 선택한 모드 타입
-        Select Case IntModeType
-            Case 1    'Maximum Plus, Pro
+        Select Case FormSetting.SelectModeType
+            Case ModeList.MAXIMUM    'Maximum Plus, Pro
                 MAXIMUM_ET_UseReadFunc()
             Case Else
                 MsgBox("잘못된 경로입니다.", MsgBoxStyle.Critical, FormName)
@@ -580,9 +577,8 @@ LoadEnd:
     ''' Mode 2 is the only mode that runs the ALTO read.
     ''' </summary>
     Private Sub btnALAllRead_Click(sender As System.Object, e As System.EventArgs) Handles btnALAllRead.Click
-        Dim IntModeType As Short = FormSetting.SelectModeType    '현재 선택한 모드 타입
-        Select Case IntModeType
-            Case 2    'ALTO
+        Select Case FormSetting.SelectModeType
+            Case ModeList.ALTO    'ALTO
                 ALTO_ALL_UseReadFunc()
             Case Else
                 MsgBox("잘못된 경로입니다.", MsgBoxStyle.Critical, FormName)

@@ -189,7 +189,7 @@ QuitPart:
         ' Authorisation is only wired for mode 0. Any other mode gets an error message and nothing
         ' is sent.
         Select Case FormSetting.SelectModeType
-            Case 0
+            Case ModeList.DUALSONIC
                 DUALSONIC_DevAuth()
             Case Else
                 MsgBox("잘못된 경로입니다.", MsgBoxStyle.Critical, FormName)
@@ -258,7 +258,7 @@ QuitPart:
 #Region "DEVICE_READ"
     Private Sub btnDvRead_Click(sender As Object, e As EventArgs) Handles btnDvRead.Click
         Select Case FormSetting.SelectModeType
-            Case 0
+            Case ModeList.DUALSONIC
                 DUALSONIC_DevRead()
             Case Else
                 MsgBox("잘못된 경로입니다.", MsgBoxStyle.Critical, FormName)
@@ -359,7 +359,7 @@ QuitPart:
 #Region "DEVICE_WRITE"
     Private Sub btnDvWrite_Click(sender As Object, e As EventArgs) Handles btnDvWrite.Click
         Select Case FormSetting.SelectModeType
-            Case 0
+            Case ModeList.DUALSONIC
                 DUALSONIC_DevWrite()
             Case Else
                 MsgBox("잘못된 경로입니다.", MsgBoxStyle.Critical, FormName)
@@ -731,7 +731,7 @@ QuitPart:
     Private Sub btnMxAllRead_Click(sender As Object, e As EventArgs) Handles btnMxAllRead.Click
         Select Case FormSetting.SelectModeType
             ' Reading all data is only wired for mode 1.
-            Case 1
+            Case ModeList.MAXIMUM
                 MAXIMUM_UseReadFunc()
             Case Else
                 MsgBox("잘못된 경로입니다.", MsgBoxStyle.Critical, FormName)

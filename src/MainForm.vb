@@ -215,7 +215,7 @@ Partial Public Class MainForm
         ' SelectModeType drives the auth, write, firmware and usage-view dispatch: 0 DUALSONIC, 1
         ' MAXIMUM, 2 ALTO, 3 EFFECT, 4 LOW_PROD, 5 LDM.
         If SelectedModelInfo.DeviceTypeCode = "D" Then      '장비모델 설정 후 사용여부에 따른 경로 설정
-            SelectModeType = 0
+            SelectModeType = ModeList.DUALSONIC
             FormSetting.DUALForm_Setting()
             Call DUALSONIC_UseOn()
             Call Device_UseOn()
@@ -225,27 +225,27 @@ Partial Public Class MainForm
             ' whatever its other flags are. Combinations not listed below leave SelectModeType and
             ' the layout as they were.
             If SelectedModelInfo.LdmUseYn = "Y" Then
-                SelectModeType = 5
+                SelectModeType = ModeList.LDM
                 FormSetting.LDMForm_Setting()
                 Call LDM_UseOn()
                 btnALFuncReset1.Enabled = False
             ElseIf SelectedModelInfo.LowProdUseYn = "Y" Then
-                SelectModeType = 4
+                SelectModeType = ModeList.LOW_PROD
                 FormSetting.LOW_PRODForm_Setting()
                 Call LOW_PROD_UseOn()
                 btnALFuncReset1.Enabled = False
             ElseIf SelectedModelInfo.HifuUseYn = "Y" And SelectedModelInfo.RfUseYn = "Y" And SelectedModelInfo.EpUseYn = "Y" Then
-                SelectModeType = 1
+                SelectModeType = ModeList.MAXIMUM
                 FormSetting.MAXForm_Setting()
                 Call MAXIMUM_UseOn()
                 btnALFuncReset1.Enabled = True
             ElseIf SelectedModelInfo.HifuUseYn = "Y" And SelectedModelInfo.RfUseYn = "N" And SelectedModelInfo.EpUseYn = "N" Then
-                SelectModeType = 3
+                SelectModeType = ModeList.EFFECT
                 FormSetting.EFFECTForm_Setting()
                 Call EFFECT_UseOn()
                 btnALFuncReset1.Enabled = True
             ElseIf SelectedModelInfo.HifuUseYn = "N" And SelectedModelInfo.RfUseYn = "Y" And SelectedModelInfo.EpUseYn = "Y" Then
-                SelectModeType = 2
+                SelectModeType = ModeList.ALTO
                 FormSetting.ALTOForm_Setting()
                 Call ALTO_UseOn()
                 btnALFuncReset1.Enabled = False
@@ -311,17 +311,17 @@ Partial Public Class MainForm
             Call Device_UseOn()
         ElseIf rdbUseTime.Checked Then
             Select Case SelectModeType
-                Case 0      'DUALSONIC+일 경우
+                Case ModeList.DUALSONIC      'DUALSONIC+일 경우
                     DUALSONIC_UseOn()
-                Case 1      'MAXIMUM/f-12 일 경우
+                Case ModeList.MAXIMUM      'MAXIMUM/f-12 일 경우
                     MAXIMUM_UseOn()
-                Case 2      'ALTO 일 경우
+                Case ModeList.ALTO      'ALTO 일 경우
                     ALTO_UseOn()
-                Case 3      'EFFECT 일 경우
+                Case ModeList.EFFECT      'EFFECT 일 경우
                     EFFECT_UseOn()
-                Case 4      'LOW_PROD 일 경우
+                Case ModeList.LOW_PROD      'LOW_PROD 일 경우
                     LOW_PROD_UseOn()
-                Case 5      'LDM 일 경우
+                Case ModeList.LDM      'LDM 일 경우
                     LDM_UseOn()
                 Case Else
                     MsgBox("잘못된 경로입니다.", vbCritical, FormName)
@@ -444,9 +444,9 @@ Partial Public Class MainForm
 
     Private Sub btnAuth_Click(sender As Object, e As EventArgs) Handles btnAuth.Click
         Select Case SelectModeType
-            Case 0      'DUALSONIC+일 경우
+            Case ModeList.DUALSONIC      'DUALSONIC+일 경우
                 Call DUALSONIC_AuthFunc()
-            Case 1, 2, 3, 4, 5
+            Case ModeList.MAXIMUM, ModeList.ALTO, ModeList.EFFECT, ModeList.LOW_PROD, ModeList.LDM
                 Call FlashDataReset()
             Case Else
                 MsgBox("잘못된 경로입니다.", vbCritical, FormName)
@@ -455,7 +455,7 @@ Partial Public Class MainForm
 
     Private Sub btnFwRead_Click(sender As Object, e As EventArgs) Handles btnFwRead.Click
         Select Case SelectModeType
-            Case 0, 1, 2, 3, 4, 5
+            Case ModeList.DUALSONIC, ModeList.MAXIMUM, ModeList.ALTO, ModeList.EFFECT, ModeList.LOW_PROD, ModeList.LDM
                 Call FwReadFunc()
             Case Else
                 MsgBox("잘못된 경로입니다.", vbCritical, FormName)
@@ -671,9 +671,9 @@ ENDp:
 
     Private Sub btnIfWrite_Click(sender As Object, e As EventArgs) Handles btnIfWrite.Click
         Select Case SelectModeType
-            Case 0      'DUALSONIC+일 경우
+            Case ModeList.DUALSONIC      'DUALSONIC+일 경우
                 Call DUALSONIC_WriteFunc()
-            Case 1, 2, 3, 4, 5
+            Case ModeList.MAXIMUM, ModeList.ALTO, ModeList.EFFECT, ModeList.LOW_PROD, ModeList.LDM
                 Call MAXIMUM_WriteFunc()
             Case Else
                 MsgBox("잘못된 경로입니다.", vbCritical, FormName)
