@@ -18,7 +18,7 @@ Partial Public Class MainForm
 
             ' A search result of -1 or -2 is a failure code, not data. It is copied to ErrorCode
             ' so the status box can show it.
-            If Func1 = -1 Or Func1 = -2 Then
+            If Func1 = ErrorList.SendError Or Func1 = ErrorList.ReceiveError Then
                 ErrorCode = Func1
                 GoTo ReadError
             End If
@@ -75,7 +75,7 @@ Partial Public Class MainForm
 
             Func3 = RunTimeSearch()
 
-            If Func3 = -1 Or Func3 = -2 Then
+            If Func3 = ErrorList.SendError Or Func3 = ErrorList.ReceiveError Then
                 ErrorCode = Func3
                 GoTo ReadError
             End If
@@ -138,7 +138,7 @@ ReadOK:
 
             Dim Func2 As String = ALTOLBSearch()
 
-            If Func2 = -1 Or Func2 = -2 Then
+            If Func2 = ErrorList.SendError Or Func2 = ErrorList.ReceiveError Then
                 ErrorCode = Func2
                 GoTo ReadError
             End If

@@ -103,7 +103,7 @@ ErrorHandler:
             ' -5 marks input rejected before anything is sent.
             If AreaWriteStart() = True Then
 
-                Errcode = -5
+                Errcode = ErrorList.DataError
 
                 GoTo ErrorHandler
 
@@ -129,7 +129,7 @@ ErrorHandler:
                 Errcode = ErrorList.ReceiveError
                 GoTo ErrorHandler
             ElseIf ReadData <> "success" Then
-                Errcode = -3
+                Errcode = ErrorList.ResultError
                 GoTo ErrorHandler
             End If
 
@@ -147,7 +147,7 @@ ErrorHandler:
                 Errcode = ErrorList.ReceiveError
                 GoTo ErrorHandler
             ElseIf ReadData <> "success" Then
-                Errcode = -3
+                Errcode = ErrorList.ResultError
                 GoTo ErrorHandler
             End If
 
@@ -177,7 +177,7 @@ ErrorHandler:
 
             If AreaWriteStart() = True Then
 
-                Errcode = -5
+                Errcode = ErrorList.DataError
 
                 GoTo ErrorHandler
 
@@ -345,7 +345,7 @@ ErrorHandler:
                 GoTo ErrorHandler
 
             ElseIf ReadData.Length <> 10 Then
-                Errcode = -5
+                Errcode = ErrorList.DataError
 
                 GoTo ErrorHandler
 
@@ -409,7 +409,7 @@ ErrorHandler:
         Try
 
             If TDWriteStart() Then
-                Errcode = -5
+                Errcode = ErrorList.DataError
                 GoTo ErrorHandler
             End If
 
@@ -440,7 +440,7 @@ ErrorHandler:
         Try
 
             If TDWriteStart() Then
-                Errcode = -5
+                Errcode = ErrorList.DataError
                 GoTo ErrorHandler
             End If
 

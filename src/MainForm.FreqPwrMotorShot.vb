@@ -29,7 +29,7 @@ Partial Public Class MainForm
             ' A write counts only when the reply is literally "success". Any other text gives -3.
             ' The string "False" is the receive-failure marker.
             If (ReceivedString <> "success") Then
-                ReturnResult = -3
+                ReturnResult = ErrorList.ResultError
                 GoTo ErrorCheck
             End If
 
@@ -47,7 +47,7 @@ Partial Public Class MainForm
                 GoTo ErrorCheck
             End If
             If (ReceivedString <> "success") Then
-                ReturnResult = -3
+                ReturnResult = ErrorList.ResultError
                 GoTo ErrorCheck
             End If
 
@@ -96,7 +96,7 @@ ExitFunc:
             ' database row untouched.
             Dim ReturnValue As SByte = FPWrtieSetting(SetFreq, SetPower)
             Select Case ReturnValue
-                Case -1, -2
+                Case ErrorList.SendError, ErrorList.ReceiveError
                     ReturnResult = ReturnValue
                     GoTo ErrorCheck
             End Select
@@ -113,7 +113,7 @@ ExitFunc:
                 Dim bCheck As Boolean = TDNameDBLoad(SerialNumber)
                 If (bCheck = False) Then
                     MsgBox("TD 시리얼 번호가 데이터베이스에 등록되어 있지 않습니다.", MsgBoxStyle.Critical, FormName)
-                    ReturnResult = -2
+                    ReturnResult = ErrorList.ReceiveError
                     GoTo ErrorCheck
                 End If
 
@@ -162,9 +162,9 @@ ExitFunc:
             Dim SetPower2 As Single = CSng(txbPower2.Text)
             Dim SetFreq3 As Integer = Val(txbFreq3.Text)
             Dim SetPower3 As Single = CSng(txbPower3.Text)
-            Dim ReturnValue As String = ldmfpwriteSetting(SetFreq, SetPower, SetFreq2, SetPower2, SetFreq3, SetPower3)
+            Dim ReturnValue As SByte = ldmfpwriteSetting(SetFreq, SetPower, SetFreq2, SetPower2, SetFreq3, SetPower3)
             Select Case ReturnValue
-                Case -1, -2
+                Case ErrorList.SendError, ErrorList.ReceiveError
                     ReturnResult = ReturnValue
                     GoTo ErrorCheck
             End Select
@@ -179,7 +179,7 @@ ExitFunc:
                 Dim bCheck As Boolean = TDNameDBLoad(SerialNumber)
                 If (bCheck = False) Then
                     MsgBox("LDM 시리얼 번호가 데이터베이스에 등록되어 있지 않습니다.", MsgBoxStyle.Critical, FormName)
-                    ReturnResult = -2
+                    ReturnResult = ErrorList.ReceiveError
                     GoTo ErrorCheck
                 End If
 
@@ -220,15 +220,15 @@ ExitFunc:
         cmdMessage = "[" & tmpCmdMessage & " " & Frequency & "," & Power & "]" & vbNewLine
 
         If (SendData(cmdMessage)) Then
-            Return Str(ErrorList.SendError)
+            Return ErrorList.SendError
         End If
         Dim ReceivedString = PollingReceiveData(2500)
         ' Anything other than an exact echo, including an empty reply or a timeout, counts as a
         ' mismatch (-2).
         If (ReceivedString <> Frequency & "," & [Power]) Then
-            Return -2
+            Return ErrorList.ReceiveError
         End If
-        Return 0
+        Return ErrorList.NonError
     End Function
 #End Region
 
@@ -242,14 +242,14 @@ ExitFunc:
         ' per-channel pairs. The echo check below expects the same order.
         cmdMessage = "[" & tmpCmdMessage & " " & Frequency1 & "," & Frequency2 & "," & Frequency3 & "," & Power1 & "," & Power2 & "," & Power3 & "]" & vbNewLine
         If (SendData(cmdMessage)) Then
-            Return Str(ErrorList.SendError)
+            Return ErrorList.SendError
         End If
         Dim ReceivedString = PollingReceiveData(2500)
         If (ReceivedString <> Frequency1 & "," & Frequency2 & "," & Frequency3 & "," & Power1 & "," & Power2 & "," & Power3) Then
-            Return -2
+            Return ErrorList.ReceiveError
         End If
 
-        Return 0
+        Return ErrorList.NonError
     End Function
 #End Region
 
@@ -358,7 +358,7 @@ ExitFunc:
         If (UBound(tmpLine) = 4) Then
             Return ReceiveString
         End If
-        Return -2
+        Return ErrorList.ReceiveError
     End Function
 #End Region
 
@@ -466,7 +466,7 @@ ExitFunc:
                 Dim bCheck As Boolean = TDNameDBLoad(SerialNumber)
                 If (bCheck = False) Then
                     MsgBox("TD 시리얼 번호가 데이터베이스에 등록되어 있지 않습니다.", MsgBoxStyle.Critical, FormName)
-                    ReturnResult = -2
+                    ReturnResult = ErrorList.ReceiveError
                     GoTo ErrorCheck
                 End If
                 ' The database stores the rounded pulse that was sent to the device.
@@ -500,9 +500,9 @@ ExitFunc:
         End If
         Dim ReceivedString = PollingReceiveData(1000)
         If (ReceivedString = SetPulse & ",0,0,0,0") Then
-            Return 0
+            Return ErrorList.NonError
         End If
-        Return -2
+        Return ErrorList.ReceiveError
     End Function
 #End Region
 

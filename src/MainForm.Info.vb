@@ -21,7 +21,7 @@ Partial Public Class MainForm
             'Info 출력 준비 시작 - 결과 값을 받아 함수 종료 여부를 결정한다.
             If InfoWriteStart() Then
                 ' A True result from InfoWriteStart aborts with -5 before anything is sent.
-                LastResult = -5
+                LastResult = ErrorList.DataError
                 GoTo ERROR_END
             End If
 
@@ -34,7 +34,7 @@ Partial Public Class MainForm
             tmpCmdMessage = "cartmanu"
             cmdMessage = "[sb" + tmpCmdMessage + " " + txbIfCode.Text + "]" 'Based on DualSonicMAX Q9-IP [Ver 21-9-22] Protocol
             If SerialPortMoudule.SendData(cmdMessage) Then
-                LastResult = -1
+                LastResult = ErrorList.SendError
                 GoTo ERROR_END
             End If
 
@@ -43,10 +43,10 @@ Partial Public Class MainForm
             ' The text "False" from PollingReceiveData marks a failed receive, which is kept apart
             ' from a wrong reply.
             If ReceivedMsg = "False" Then
-                LastResult = -2
+                LastResult = ErrorList.ReceiveError
                 GoTo ERROR_END
             ElseIf ReceivedMsg <> "success" Then
-                LastResult = -3
+                LastResult = ErrorList.ResultError
                 GoTo ERROR_END
             End If
 
@@ -58,17 +58,17 @@ Partial Public Class MainForm
             ' sends the type again on its own.
             cmdMessage = "[sb" + tmpCmdMessage + " " + ProductCode & TypeValue + "]" 'Based on DualSonicMAX Q9-IP [Ver 21-9-22] Protocol
             If SerialPortMoudule.SendData(cmdMessage) Then
-                LastResult = -1
+                LastResult = ErrorList.SendError
                 GoTo ERROR_END
             End If
 
             '출력 결과 확인
             ReceivedMsg = SerialPortMoudule.PollingReceiveData(1500)
             If ReceivedMsg = "False" Then
-                LastResult = -2
+                LastResult = ErrorList.ReceiveError
                 GoTo ERROR_END
             ElseIf ReceivedMsg <> "success" Then
-                LastResult = -3
+                LastResult = ErrorList.ResultError
                 GoTo ERROR_END
             End If
 
@@ -77,17 +77,17 @@ Partial Public Class MainForm
             tmpCmdMessage = "carttype"
             cmdMessage = "[sb" + tmpCmdMessage + " " + TypeValue + "]" 'Based on DualSonicMAX Q9-IP [Ver 21-9-22] Protocol
             If SerialPortMoudule.SendData(cmdMessage) Then
-                LastResult = -1
+                LastResult = ErrorList.SendError
                 GoTo ERROR_END
             End If
 
             '출력 결과 확인
             ReceivedMsg = SerialPortMoudule.PollingReceiveData(1500)
             If ReceivedMsg = "False" Then
-                LastResult = -2
+                LastResult = ErrorList.ReceiveError
                 GoTo ERROR_END
             ElseIf ReceivedMsg <> "success" Then
-                LastResult = -3
+                LastResult = ErrorList.ResultError
                 GoTo ERROR_END
             End If
 
@@ -99,11 +99,11 @@ Partial Public Class MainForm
             ' Or evaluates both calls, and either "FAIL" aborts with -5 before the serial step is
             ' sent.
             If SerialNumValue = "FAIL" Or MonthValue = "FAIL" Then
-                LastResult = -5
+                LastResult = ErrorList.DataError
                 GoTo ERROR_END
             Else
                 If SerialNumValue.Length <> 6 Then
-                    LastResult = -5 'The setting Serial number length abnormal
+                    LastResult = ErrorList.DataError 'The setting Serial number length abnormal
                     GoTo ERROR_END
                 End If
             End If
@@ -128,17 +128,17 @@ Partial Public Class MainForm
             tmpCmdMessage = "cartsn"
             cmdMessage = "[sb" + tmpCmdMessage + " " + AllSerialNum + "]" 'Based on DualSonicMAX Q9-IP [Ver 21-9-22] Protocol
             If SerialPortMoudule.SendData(cmdMessage) Then
-                LastResult = -1
+                LastResult = ErrorList.SendError
                 GoTo ERROR_END
             End If
 
             '출력 결과 확인
             ReceivedMsg = SerialPortMoudule.PollingReceiveData(1500)
             If ReceivedMsg = "False" Then
-                LastResult = -2
+                LastResult = ErrorList.ReceiveError
                 GoTo ERROR_END
             ElseIf ReceivedMsg <> "success" Then
-                LastResult = -3
+                LastResult = ErrorList.ResultError
                 GoTo ERROR_END
             End If
 
@@ -175,7 +175,7 @@ FUNC_END:
         Try
             'Info 출력 준비 시작 - 결과 값을 받아 함수 종료 여부를 결정한다.
             If InfoWriteStart() Then
-                LastResult = -5
+                LastResult = ErrorList.DataError
                 GoTo ERROR_END
             End If
 
@@ -201,7 +201,7 @@ FUNC_END:
                 ' missing or unregistered TD stops the run without writing to the device.
                 If TDExist = False Then
                     MsgBox("TD 시리얼 번호가 데이터베이스에 등록되어 있지 않습니다.", MsgBoxStyle.Critical, FormName)
-                    LastResult = -2
+                    LastResult = ErrorList.ReceiveError
                     GoTo ERROR_END
                 End If
             End If
@@ -233,7 +233,7 @@ FUNC_END:
                 ' also appear in the echo.
                 Dim OptimumResult As Short = OptimumInfoWrite(txbIfCode.Text, SerialNumValue, SelectedModelInfo.Code, TypeValue, AfterOptValue, 82, 0)
 
-                If OptimumResult = -1 Or OptimumResult = -2 Then
+                If OptimumResult = ErrorList.SendError Or OptimumResult = ErrorList.ReceiveError Then
                     'Max 제품은 FAIL을 가져온다
                     LastResult = OptimumResult
                     GoTo ERROR_END
@@ -251,7 +251,7 @@ FUNC_END:
                 ' UPDATE stores that text as Product_SN.
                 Dim MaximumResult As Short = MAXInfoWrite(txbIfCode.Text, SerialNumValue, StandMaxCode, 82, 0)
 
-                If MaximumResult = -1 Or MaximumResult = -2 Then
+                If MaximumResult = ErrorList.SendError Or MaximumResult = ErrorList.ReceiveError Then
                     'Max 제품은 FAIL을 가져온다
                     LastResult = MaximumResult
                     GoTo ERROR_END
@@ -324,7 +324,7 @@ FUNC_END:
         cmdMessage = "[" + tmpCmdMessage + " " & Factory & "," & ProdNum & "," & ModelType & "," & ModelOpt & "," & QcOpt & "," & AboardNum & "," & AgencyNum & "]" + vbNewLine
 
         If SerialPortMoudule.SendData(cmdMessage) Then
-            Return -1
+            Return ErrorList.SendError
         Else
             '출력 결과 확인
             Dim ReceivedMsg = SerialPortMoudule.PollingReceiveData(2000)
@@ -332,11 +332,11 @@ FUNC_END:
             ' brackets. Any difference, including a failed receive, returns -2.
             If ReceivedMsg <> Factory & "," & ProdNum & "," & ModelType & "," &
                                ModelOpt & "," & QcOpt & "," & AboardNum & "," & AgencyNum Then
-                Return -2
+                Return ErrorList.ReceiveError
             End If
         End If
 
-        Return 0
+        Return ErrorList.NonError
     End Function
 
     ''' <summary>
@@ -347,18 +347,18 @@ FUNC_END:
         cmdMessage = "[" + tmpCmdMessage + " " & Factory & "," & ProdNum & "," & ModelType & "," & AboardNum & "," & AgencyNum & "]" + vbNewLine
 
         If SerialPortMoudule.SendData(cmdMessage) Then
-            Return -1
+            Return ErrorList.SendError
         Else
             '출력 결과 확인
             Dim ReceivedMsg = SerialPortMoudule.PollingReceiveData(2000)
             ' Only this MAX echo compares Factory in lower case; OptimumInfoWrite expects it back
             ' as sent. A factory of "AB" must come back as "ab,..." here.
             If ReceivedMsg <> Factory.ToLower() & "," & ProdNum & "," & ModelType & "," & AboardNum & "," & AgencyNum Then
-                Return -2
+                Return ErrorList.ReceiveError
             End If
         End If
 
-        Return 0
+        Return ErrorList.NonError
     End Function
 
     ''' <summary>
@@ -437,14 +437,14 @@ FUNC_END:
             tmpCmdMessage = "cartmanu"
             cmdMessage = "[sb" + tmpCmdMessage + "]" 'Based on DualSonicMAX Q9-IP [Ver 21-9-22] Protocol
             If SerialPortMoudule.SendData(cmdMessage) Then
-                LastResult = -1
+                LastResult = ErrorList.SendError
                 GoTo ERROR_END
             End If
 
             '입력 결과 확인
             ReceivedMsg = SerialPortMoudule.PollingReceiveData(1500)
             If ReceivedMsg = "False" Then
-                LastResult = -2
+                LastResult = ErrorList.ReceiveError
                 GoTo ERROR_END
             Else
                 txbIfCode.Text = ReceivedMsg
@@ -456,12 +456,12 @@ FUNC_END:
             tmpCmdMessage = "ctmodel"
             cmdMessage = "[sb" + tmpCmdMessage + "]" 'Based on DualSonicMAX Q9-IP [Ver 21-9-22] Protocol
             If SerialPortMoudule.SendData(cmdMessage) Then
-                LastResult = -1
+                LastResult = ErrorList.SendError
                 GoTo ERROR_END
             End If
             ReceivedMsg = SerialPortMoudule.PollingReceiveData(1500)
             If ReceivedMsg = "False" Then
-                LastResult = -2
+                LastResult = ErrorList.ReceiveError
                 GoTo ERROR_END
             End If
 
@@ -473,7 +473,7 @@ FUNC_END:
             ' Only the first character of the ctmodel reply is kept. Val turns a non-digit into 0,
             ' and the Short is compared with the code as a number.
             If OffSetNum <> SelectedModelInfo.Code Then
-                LastResult = -5
+                LastResult = ErrorList.DataError
                 MsgBox(SelectedModelInfo.Name + " 제품군이 아닙니다.", MsgBoxStyle.Critical, FormName)
                 GoTo ERROR_END
             End If
@@ -484,14 +484,14 @@ FUNC_END:
             tmpCmdMessage = "carttype"
             cmdMessage = "[sb" + tmpCmdMessage + "]" 'Based on DualSonicMAX Q9-IP [Ver 21-9-22] Protocol
             If SerialPortMoudule.SendData(cmdMessage) Then
-                LastResult = -1
+                LastResult = ErrorList.SendError
                 GoTo ERROR_END
             End If
 
             '출력 결과 확인
             ReceivedMsg = SerialPortMoudule.PollingReceiveData(1500)
             If ReceivedMsg = "False" Then
-                LastResult = -2
+                LastResult = ErrorList.ReceiveError
                 GoTo ERROR_END
             End If
 
@@ -517,7 +517,7 @@ FUNC_END:
             tmpCmdMessage = "cartsn"
             cmdMessage = "[sb" + tmpCmdMessage + "]" 'Based on DualSonicMAX Q9-IP [Ver 21-9-22] Protocol
             If SerialPortMoudule.SendData(cmdMessage) Then
-                LastResult = -1
+                LastResult = ErrorList.SendError
                 GoTo ERROR_END
             End If
 
@@ -526,7 +526,7 @@ FUNC_END:
             Dim SerialNumValue As Long
 
             If ReceivedMsg = "False" Then
-                LastResult = -2
+                LastResult = ErrorList.ReceiveError
                 GoTo ERROR_END
             Else
 
@@ -554,7 +554,7 @@ FUNC_END:
             ' 12 is one offset digit, one type digit and the 10-digit year/month/serial. Any other
             ' length stops with -5 before the fields are filled.
             If AllSerialNum.Length <> 12 Then
-                LastResult = -5
+                LastResult = ErrorList.DataError
                 GoTo ERROR_END
             End If
             ' Positions 8-10 go before 5-7, which undoes the swap made on write. After the offset
@@ -578,7 +578,7 @@ FUNC_END:
                 comboBoxClass.SelectedIndex = ProductIndex
             Else
                 'Invalid Arguemetn
-                LastResult = -5
+                LastResult = ErrorList.DataError
                 GoTo ERROR_END
             End If
 
@@ -589,7 +589,7 @@ FUNC_END:
                 comboBoxColor.SelectedIndex = ProductIndex
             Else
                 'Invalid Arguemetn
-                LastResult = -5
+                LastResult = ErrorList.DataError
                 GoTo ERROR_END
             End If
 
@@ -665,7 +665,7 @@ FUNC_END:
                 ' A 2-character code, 1-character colour, 10-digit serial and 3-character
                 ' class/type/version total 16. Only the total is checked, not each field.
                 If AllSerialNum.Length <> 16 Then
-                    LastResult = -5
+                    LastResult = ErrorList.DataError
                     GoTo ERROR_END
                 End If
                 txbIfNumber.Text = AllSerialNum
@@ -680,7 +680,7 @@ FUNC_END:
 
                 '모델명 같으면 표시 아니면 에러
                 If UnitField <> SelectedModelInfo.Code Then
-                    LastResult = -5
+                    LastResult = ErrorList.DataError
                     MsgBox(SelectedModelInfo.Name + " 제품군이 아닙니다.", MsgBoxStyle.Critical, FormName)
                     GoTo ERROR_END
                 End If
@@ -690,7 +690,7 @@ FUNC_END:
                 If FindIndexValue <> -1 Then
                     comboBoxType.SelectedIndex = FindIndexValue
                 Else
-                    LastResult = -5
+                    LastResult = ErrorList.DataError
                     GoTo ERROR_END
                 End If
 
@@ -699,7 +699,7 @@ FUNC_END:
                 If FindIndexValue <> -1 Then
                     comboBoxColor.SelectedIndex = FindIndexValue
                 Else
-                    LastResult = -5
+                    LastResult = ErrorList.DataError
                     GoTo ERROR_END
                 End If
 
@@ -708,7 +708,7 @@ FUNC_END:
                 If FindIndexValue <> -1 Then
                     comboBoxClass.SelectedIndex = FindIndexValue
                 Else
-                    LastResult = -5
+                    LastResult = ErrorList.DataError
                     GoTo ERROR_END
                 End If
 
@@ -717,7 +717,7 @@ FUNC_END:
                 If FindIndexValue <> -1 Then
                     comboBoxVersion.SelectedIndex = FindIndexValue
                 Else
-                    LastResult = -5
+                    LastResult = ErrorList.DataError
                     GoTo ERROR_END
                 End If
 
@@ -744,7 +744,7 @@ FUNC_END:
                 ' character of the code is compared as the model.
                 AllSerialNum = StandMaxCode & SerialNum
                 If AllSerialNum.Length <> 12 Then
-                    LastResult = -5
+                    LastResult = ErrorList.DataError
                     GoTo ERROR_END
                 End If
                 ' This uses the same digit swap as the MAX write display: digits 8-10 come before
@@ -761,7 +761,7 @@ FUNC_END:
 
                 '모델명 같으면 표시 아니면 에러
                 If ModelCodeValue <> SelectedModelInfo.Code Then
-                    LastResult = -5
+                    LastResult = ErrorList.DataError
                     MsgBox(SelectedModelInfo.Name + " 제품군이 아닙니다.", MsgBoxStyle.Critical, FormName)
                     GoTo ERROR_END
                 End If
@@ -771,7 +771,7 @@ FUNC_END:
                 If FindIndexValue <> -1 Then
                     comboBoxType.SelectedIndex = FindIndexValue
                 Else
-                    LastResult = -5
+                    LastResult = ErrorList.DataError
                     GoTo ERROR_END
                 End If
 
@@ -780,7 +780,7 @@ FUNC_END:
                 If FindIndexValue <> -1 Then
                     comboBoxColor.SelectedIndex = FindIndexValue
                 Else
-                    LastResult = -5
+                    LastResult = ErrorList.DataError
                     GoTo ERROR_END
                 End If
 
@@ -789,7 +789,7 @@ FUNC_END:
                 If FindIndexValue <> -1 Then
                     comboBoxClass.SelectedIndex = FindIndexValue
                 Else
-                    LastResult = -5
+                    LastResult = ErrorList.DataError
                     GoTo ERROR_END
                 End If
 
@@ -818,14 +818,14 @@ FUNC_END:
         tmpCmdMessage = "rdsconf1"
         cmdMessage = "[" + tmpCmdMessage + "]" + vbNewLine
         If SerialPortMoudule.SendData(cmdMessage) Then
-            Return -1
+            Return ErrorList.SendError
         Else
             Dim ReceivedMsg As String = SerialPortMoudule.PollingReceiveData(2000)
             ' A reply counts as data only if it contains a comma; nothing else is checked.
             If InStr(1, ReceivedMsg, ",") > 0 Then
                 Return ReceivedMsg
             Else
-                Return -2
+                Return ErrorList.ReceiveError
             End If
         End If
     End Function
@@ -985,14 +985,14 @@ FUNC_END:
             tmpCmdMessage = "ctabroad"
             cmdMessage = "[sb" + tmpCmdMessage + "]" 'Based on DualSonicMAX Q9-IP [Ver 21-9-22] Protocol
             If SerialPortMoudule.SendData(cmdMessage) Then
-                LastResult = -1
+                LastResult = ErrorList.SendError
                 GoTo ERROR_END
             End If
 
             '입력 결과 확인
             ReceivedMsg = SerialPortMoudule.PollingReceiveData(1500)
             If ReceivedMsg = "False" Then
-                LastResult = -2
+                LastResult = ErrorList.ReceiveError
                 GoTo ERROR_END
             Else
                 txbAbroad.Text = ReceivedMsg
@@ -1004,14 +1004,14 @@ FUNC_END:
             tmpCmdMessage = "ctagency"
             cmdMessage = "[sb" + tmpCmdMessage + "]" 'Based on DualSonicMAX Q9-IP [Ver 21-9-22] Protocol
             If SerialPortMoudule.SendData(cmdMessage) Then
-                LastResult = -1
+                LastResult = ErrorList.SendError
                 GoTo ERROR_END
             End If
 
             '입력 결과 확인
             ReceivedMsg = SerialPortMoudule.PollingReceiveData(1500)
             If ReceivedMsg = "False" Then
-                LastResult = -2
+                LastResult = ErrorList.ReceiveError
                 GoTo ERROR_END
             Else
                 txbAgency.Text = ReceivedMsg

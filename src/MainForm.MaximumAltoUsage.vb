@@ -16,7 +16,7 @@ Partial Public Class MainForm
             Dim strTestAll As String = RunTimeSearch()     'Run Time를 구하는 함수를 실행
 
             'Error가 나오면
-            If strTestAll = -1 Or strTestAll = -2 Then
+            If strTestAll = ErrorList.SendError Or strTestAll = ErrorList.ReceiveError Then
                 ' "-1" means the send failed and "-2" means the field count was wrong. The String
                 ' converts implicitly to Short.
                 IntErrCode = strTestAll
@@ -62,7 +62,7 @@ Partial Public Class MainForm
 
             strTestAll = ShotErrSearch()   'Shot과 Err 측정function 실행
 
-            If strTestAll = -1 Or strTestAll = -2 Then
+            If strTestAll = ErrorList.SendError Or strTestAll = ErrorList.ReceiveError Then
                 IntErrCode = strTestAll
                 GoTo LoadError
             End If
@@ -104,7 +104,7 @@ LoadEnd:
         cmdMessage = "[" & tmpCmdMessage & "]" & vbCrLf
 
         If SendData(cmdMessage) = True Then         '전송
-            Return -1
+            Return ErrorList.SendError
         End If
         Dim PollingValue As String = PollingReceiveData(1000)   '수신(문자열)
 
@@ -114,7 +114,7 @@ LoadEnd:
         ' returned. Callers rely on this: every field they cut out before the last is then sure to
         ' be followed by a comma.
         If UBound(strValue) <> 6 Then         '배열에 없으면(-> 오류)
-            Return -2
+            Return ErrorList.ReceiveError
         End If
 
 
@@ -131,7 +131,7 @@ LoadEnd:
         cmdMessage = "[" & tmpCmdMessage & "]" & vbCrLf
 
         If SendData(cmdMessage) = True Then         '전송
-            Return -1
+            Return ErrorList.SendError
         End If
         Dim PollingValue As String = PollingReceiveData(1000)    '수신(문자열)
 
@@ -139,7 +139,7 @@ LoadEnd:
         strValue = Split(PollingValue, ",")     '문자열을 ,로 잘라 배열로만듬
         ' The reply must split into exactly five fields, otherwise "-2" is returned.
         If UBound(strValue) <> 4 Then         '배열에 없으면(-> 오류)
-            Return -2
+            Return ErrorList.ReceiveError
         End If
 
 
@@ -155,14 +155,14 @@ LoadEnd:
         cmdMessage = "[" & tmpCmdMessage & "]" & vbCrLf
 
         If SendData(cmdMessage) = True Then         '전송
-            Return -1
+            Return ErrorList.SendError
         End If
         Dim PollingValue As String = PollingReceiveData(1000)    '수신(문자열)
 
         Dim strValue() As String
         strValue = Split(PollingValue, ",")     '문자열을 ,로 잘라 배열로만듬
         If UBound(strValue) <> 4 Then         '배열에 없으면(-> 오류)
-            Return -2
+            Return ErrorList.ReceiveError
         End If
 
 
@@ -178,14 +178,14 @@ LoadEnd:
         cmdMessage = "[" & tmpCmdMessage & "]" & vbCrLf
 
         If SendData(cmdMessage) = True Then         '전송
-            Return -1
+            Return ErrorList.SendError
         End If
         Dim PollingValue As String = PollingReceiveData(1000)    '수신(문자열)
 
         Dim strValue() As String
         strValue = Split(PollingValue, ",")     '문자열을 ,로 잘라 배열로만듬
         If UBound(strValue) <> 4 Then         '배열에 없으면(-> 오류)
-            Return -2
+            Return ErrorList.ReceiveError
         End If
 
 
@@ -204,14 +204,14 @@ LoadEnd:
             CStr(RFTime) & "," & CStr(MCTime) & "," & CStr(EPTime) & "]" & vbCrLf
 
         If SendData(cmdMessage) = True Then         '전송
-            Return -1
+            Return ErrorList.SendError
         End If
         Dim PollingValue As String = PollingReceiveData(1000)    '수신(문자열)
 
         Dim strValue() As String
         strValue = Split(PollingValue, ",")     '문자열을 ,로 잘라 배열로만듬
         If UBound(strValue) <> 4 Then         '배열에 없으면(-> 오류)
-            Return -2
+            Return ErrorList.ReceiveError
         End If
 
 
@@ -251,7 +251,7 @@ LoadEnd:
                     Dim strReturn As String = RunTimeWrtie(0, 0, 0, 0, 0, 0, 0)     'Runtime 초기화
 
                     '에러 있는지 확인
-                    If strReturn = -1 Or strReturn = -2 Then        'Error면
+                    If strReturn = ErrorList.SendError Or strReturn = ErrorList.ReceiveError Then        'Error면
                         IntErrCode = strReturn
                         GoTo LoadError
                     End If
@@ -262,7 +262,7 @@ LoadEnd:
                 Case Else
                     ' -5 marks a user cancel, so it can be told apart from the -1 and -2 link
                     ' errors.
-                    IntErrCode = -5
+                    IntErrCode = ErrorList.DataError
                     GoTo LoadError
             End Select
 
@@ -315,7 +315,7 @@ LoadEnd:
             Dim strTestAll As String = RunTimeSearch()     'Run Time를 구하는 함수를 실행
 
             'Error가 나오면
-            If strTestAll = -1 Or strTestAll = -2 Then
+            If strTestAll = ErrorList.SendError Or strTestAll = ErrorList.ReceiveError Then
                 IntErrCode = strTestAll
                 GoTo LoadError
             End If
@@ -389,7 +389,7 @@ LoadEnd:
 
             strTestAll = ShotErrSearch()   'Shot과 Err 측정function 실행
 
-            If strTestAll = -1 Or strTestAll = -2 Then
+            If strTestAll = ErrorList.SendError Or strTestAll = ErrorList.ReceiveError Then
                 IntErrCode = strTestAll
                 GoTo LoadError
             End If
@@ -441,7 +441,7 @@ LoadEnd:
             Dim strTestAll As String = RunTimeSearch()     'Run Time를 구하는 함수를 실행
 
             'Error가 나오면
-            If strTestAll = -1 Or strTestAll = -2 Then
+            If strTestAll = ErrorList.SendError Or strTestAll = ErrorList.ReceiveError Then
                 IntErrCode = strTestAll
                 GoTo LoadError
             End If
@@ -609,7 +609,7 @@ LoadEnd:
             Dim strTestAll As String = RunTimeSearch()     'Run Time를 구하는 함수를 실행
 
             'Error가 나오면
-            If strTestAll = -1 Or strTestAll = -2 Then
+            If strTestAll = ErrorList.SendError Or strTestAll = ErrorList.ReceiveError Then
                 IntErrCode = strTestAll
                 GoTo LoadError
             End If
@@ -657,7 +657,7 @@ LoadEnd:
 
             strTestAll = ShotErrSearch()   'Shot과 Err 측정function 실행
 
-            If strTestAll = -1 Or strTestAll = -2 Then
+            If strTestAll = ErrorList.SendError Or strTestAll = ErrorList.ReceiveError Then
                 IntErrCode = strTestAll
                 GoTo LoadError
             End If

@@ -12,7 +12,7 @@ Partial Public Class MainForm
         Try
 
             If ShotWriteStart() Then
-                errCode = -5
+                errCode = ErrorList.DataError
                 GoTo ErrorPart
             End If
 
@@ -20,7 +20,7 @@ Partial Public Class MainForm
             ' box counts as 0.
             If Val(txbShot.Text) > Val(txbMaxShot.Text) Then
                 MsgBox("현재 샷 수가 전체 샷 수보다 큽니다.", MsgBoxStyle.Exclamation, FormName)
-                errCode = -5
+                errCode = ErrorList.DataError
                 GoTo ErrorPart
             End If
 
@@ -29,7 +29,7 @@ Partial Public Class MainForm
 
             ' SendData returns True on failure, which leads to ERROR-1.
             If SendData(cmdMessage) Then
-                errCode = -1
+                errCode = ErrorList.SendError
                 GoTo ErrorPart
             End If
 
@@ -38,10 +38,10 @@ Partial Public Class MainForm
             recivedData = PollingReceiveData(1500)
 
             If recivedData = "False" Then
-                errCode = -2
+                errCode = ErrorList.ReceiveError
                 GoTo ErrorPart
             ElseIf recivedData <> "success" Then
-                errCode = -3
+                errCode = ErrorList.ResultError
                 GoTo ErrorPart
             End If
 
@@ -51,17 +51,17 @@ Partial Public Class MainForm
             cmdMessage = "[sb" & tmpCmdMessage & " " & txbMaxShot.Text & "]"
 
             If SendData(cmdMessage) Then
-                errCode = -1
+                errCode = ErrorList.SendError
                 GoTo ErrorPart
             End If
 
             recivedData = PollingReceiveData(1500)
 
             If recivedData = "False" Then
-                errCode = -2
+                errCode = ErrorList.ReceiveError
                 GoTo ErrorPart
             ElseIf recivedData <> "success" Then
-                errCode = -3
+                errCode = ErrorList.ResultError
                 GoTo ErrorPart
             End If
 
@@ -133,7 +133,7 @@ QuitPart:
                 Dim TDDBLoad As Boolean = TDNameDBLoad(PvSn)
                 If TDDBLoad = False Then
                     MsgBox("TD 시리얼 번호가 데이터베이스에 등록되어 있지 않습니다.", MsgBoxStyle.Critical, FormName)
-                    errCode = -2
+                    errCode = ErrorList.ReceiveError
                     GoTo ErrorPart
                 End If
 
@@ -169,7 +169,7 @@ QuitPart:
         If SendData(cmdMessage) Then
             ' The Integer results become strings: "-1" means the send failed, "-2" a wrong or
             ' missing echo, and "0" success.
-            Return -1
+            Return ErrorList.SendError
         End If
 
         Dim recivedData As String
@@ -177,9 +177,9 @@ QuitPart:
 
         ' Success needs the device to echo back exactly the number sent.
         If recivedData = CStr(ShotData) Then
-            Return 0
+            Return ErrorList.NonError
         Else
-            Return -2
+            Return ErrorList.ReceiveError
         End If
     End Function
 #End Region
@@ -215,7 +215,7 @@ QuitPart:
             cmdMessage = "[sb" & tmpCmdMessage & "]"
 
             If SendData(cmdMessage) Then
-                errCode = -1
+                errCode = ErrorList.SendError
                 GoTo ErrorPart
             End If
 
@@ -228,10 +228,10 @@ QuitPart:
             ' A literal "False" reply gives ERROR-2, and any other text than "success" gives
             ' ERROR-3.
             If ReceivedData = "False" Then
-                errCode = -2
+                errCode = ErrorList.ReceiveError
                 GoTo ErrorPart
             ElseIf ReceivedData <> "success" Then
-                errCode = -3
+                errCode = ErrorList.ResultError
                 GoTo ErrorPart
             End If
 
@@ -283,7 +283,7 @@ QuitPart:
             cmdMessage = "[sb" & tmpCmdMessage & "]"
 
             If SendData(cmdMessage) Then
-                errCode = -1
+                errCode = ErrorList.SendError
                 GoTo ErrorPart
             End If
 
@@ -292,14 +292,14 @@ QuitPart:
             ReceivedData = PollingReceiveData(1500)
 
             If ReceivedData = "False" Then
-                errCode = -2
+                errCode = ErrorList.ReceiveError
                 GoTo ErrorPart
             End If
 
             ' The reply must hold exactly five comma-separated fields (UBound 4). Fewer or more
             ' gives ERROR-5 before any box is filled.
             If UBound(Split(ReceivedData, ",")) <> 4 Then
-                errCode = -5
+                errCode = ErrorList.DataError
                 GoTo ErrorPart
             End If
 
@@ -405,7 +405,7 @@ QuitPart:
             DevWErrCheck = DevWriteStart()
 
             If DevWErrCheck Then
-                errCode = -5
+                errCode = ErrorList.DataError
                 GoTo ErrorPart
             End If
 
@@ -419,7 +419,7 @@ QuitPart:
             cmdMessage = "[sb" & tmpCmdMessage & " " & txbDvCode.Text & "," & serial & "," & DvNumber & "," & txbDvAbroad.Text & "," & txbDvAgency.Text & "]"
 
             If SendData(cmdMessage) Then
-                errCode = -1
+                errCode = ErrorList.SendError
                 GoTo ErrorPart
             End If
 
@@ -427,10 +427,10 @@ QuitPart:
             ReceivedData = PollingReceiveData(1500)
 
             If ReceivedData = "False" Then
-                errCode = -2
+                errCode = ErrorList.ReceiveError
                 GoTo ErrorPart
             ElseIf ReceivedData <> "success" Then
-                errCode = -3
+                errCode = ErrorList.ResultError
                 GoTo ErrorPart
             End If
 
@@ -466,7 +466,7 @@ QuitPart:
             cmdMessage = "[sb" & tmpCmdMessage & "]"
 
             If SendData(cmdMessage) Then
-                errCode = -1
+                errCode = ErrorList.SendError
                 GoTo ErrorPart
             End If
 
@@ -475,14 +475,14 @@ QuitPart:
             ReceivedData = PollingReceiveData(1500)
 
             If ReceivedData = "False" Then
-                errCode = -2
+                errCode = ErrorList.ReceiveError
                 GoTo ErrorPart
             End If
 
             ' The same five-field rule applies here: full time, ready time, face, eye and error,
             ' in that order.
             If UBound(Split(ReceivedData, ",")) <> 4 Then
-                errCode = -5
+                errCode = ErrorList.DataError
                 GoTo ErrorPart
             End If
 
@@ -600,7 +600,7 @@ QuitPart:
                 cmdMessage = "[sb" & tmpCmdMessage & " 0,0,0,0,0]"
 
                 If SendData(cmdMessage) Then
-                    errCode = -1
+                    errCode = ErrorList.SendError
                     GoTo ErrorPart
                 End If
 
@@ -608,10 +608,10 @@ QuitPart:
                 ReceivedData = PollingReceiveData(1500)
 
                 If ReceivedData = "False" Then
-                    errCode = -2
+                    errCode = ErrorList.ReceiveError
                     GoTo ErrorPart
                 ElseIf ReceivedData <> "success" Then
-                    errCode = -3
+                    errCode = ErrorList.ResultError
                     GoTo ErrorPart
                 End If
 
@@ -648,7 +648,7 @@ QuitPart:
             cmdMessage = "[sb" & tmpCmdMessage & " " & WriteData & "]"
 
             If SendData(cmdMessage) Then
-                errCode = -1
+                errCode = ErrorList.SendError
                 GoTo ErrorPart
             End If
 
@@ -656,10 +656,10 @@ QuitPart:
             ReceivedData = PollingReceiveData(1500)
 
             If ReceivedData = "False" Then
-                errCode = -2
+                errCode = ErrorList.ReceiveError
                 GoTo ErrorPart
             ElseIf ReceivedData <> "success" Then
-                errCode = -3
+                errCode = ErrorList.ResultError
                 GoTo ErrorPart
             End If
 

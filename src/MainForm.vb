@@ -485,7 +485,7 @@ Partial Public Class MainForm
             cmdMessage = "[" & tmpCmdMessage & "]"
             ' SendData returns True on failure, so this branch is the send error (-1).
             If SendData(cmdMessage) Then
-                ErrorNo = -1
+                ErrorNo = ErrorList.SendError
                 GoTo ERRORp
             End If
 
@@ -493,7 +493,7 @@ Partial Public Class MainForm
             ' that is error -2.
             sReceiveData = PollingReceiveData(10000)
             If sReceiveData = "False" Then
-                ErrorNo = -2                        '읽기 실패
+                ErrorNo = ErrorList.ReceiveError                        '읽기 실패
                 GoTo ERRORp
             End If
 
@@ -534,13 +534,13 @@ ENDp:
             tmpCmdMessage = "cartauth"
             cmdMessage = "[sb" & tmpCmdMessage & "]"
             If SendData(cmdMessage) Then
-                ErrorNo = -1
+                ErrorNo = ErrorList.SendError
                 GoTo ERRORp
             End If
 
             sReceiveData = PollingReceiveData(10000)
             If sReceiveData = "False" Then
-                ErrorNo = -2
+                ErrorNo = ErrorList.ReceiveError
                 GoTo ERRORp
             End If
 
@@ -550,7 +550,7 @@ ENDp:
                 GoTo ENDp
             Else
                 ' Any reply other than exactly "success" is error -3.
-                ErrorNo = -3
+                ErrorNo = ErrorList.ResultError
                 GoTo ERRORp
             End If
         Catch ex As Exception
@@ -602,7 +602,7 @@ ENDp:
                 ' means the device is already reset but its record is not.
                 If ckbDBUse.Checked Then
                     If Not ResetDBUpdate(tSerialNo) Then    'DB 사용일 경우 DB 테이블 업데이트
-                        ErrorNo = -4
+                        ErrorNo = ErrorList.DBError
                         GoTo ERRORp
                     End If
                 End If
