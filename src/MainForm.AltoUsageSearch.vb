@@ -424,7 +424,7 @@ ReadOK:
     ''' </summary>
     Private Sub NonTD_Search()
         ' The column order again fixes the sqlDataQuery indices used below.
-        Dim SearchQuery As String = "SELECT Product_SN, Ct_Manufacture_Name, Ct_SN, Ct_Model ,Ct_Type, Ct_Abroad, Ct_Agency, PV_SN,IFNULL(Manufacture_Date,'') as Manufacture_Date FROM telranorTesterDB.telranorNonTDTbl WHERE PV_SN = '" & MySqlHelper.EscapeString(txbLoadNum.Text) & "' Limit 1"
+        Dim SearchQuery As String = "SELECT Product_SN, Ct_Manufacture_Name, Ct_SN, Ct_Model ,Ct_Type, Ct_Abroad, Ct_Agency, PV_SN,IFNULL(Manufacture_Date,'') as Manufacture_Date FROM " & NonCartridgeTbl & " WHERE PV_SN = '" & MySqlHelper.EscapeString(txbLoadNum.Text) & "' Limit 1"
         Dim SearchResult As Integer = DBQueryReader(SearchQuery)
 
         If SearchResult Then

@@ -244,7 +244,7 @@ ErrorHandler:
                 ' The TD flag is checked first, so a model without TD uses the non-TD table even
                 ' when its LDM flag is "Y".
                 If Not SelectedModelInfo.TDUseYn = "Y" Then
-                    CartTbl = "telranorTesterDB.telranorNonTDTbl"
+                    CartTbl = MySqlMoudule.NonCartridgeTbl
                 ElseIf SelectedModelInfo.LdmUseYn = "Y" Then
                     CartTbl = MySqlMoudule.UseLDMCartridgeTbl
                 End If

@@ -277,7 +277,7 @@ FUNC_END:
                     'UseTable을 변경할 필요없음
                 Else
                     'TD 시리얼 번호 관리 기기가 아님
-                    UseTable = "telranorTesterDB.telranorNonTDTbl"
+                    UseTable = MySqlMoudule.NonCartridgeTbl
                 End If
 
                 'DB 수정 쿼리 작성
@@ -886,7 +886,7 @@ FUNC_END:
             '2. 현재 시리얼번호 부여 프로그램은 해당 TD 시리얼번호가 telranorTesterDB.telranorNonTDTbl 에 존재하는지 확인하는 방식으로
 
             '102-102-XXXX
-            DBCmd = "SELECT EXISTS (SELECT 1 FROM telranorTesterDB.telranorNonTDTbl WHERE PV_SN = '" + SqlText(TDName) + "')"
+            DBCmd = "SELECT EXISTS (SELECT 1 FROM " + MySqlMoudule.NonCartridgeTbl + " WHERE PV_SN = '" + SqlText(TDName) + "')"
         End If
 
         'DB 조회 결과 반환

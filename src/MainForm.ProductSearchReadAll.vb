@@ -81,7 +81,7 @@ Partial Public Class MainForm
     ''' boxes are blanked rather than keeping old values.
     ''' </summary>
     Private Sub NonTDProduct_Search()
-        Dim searchCmd As String = "SELECT Product_SN, Ct_Manufacture_Name, Ct_SN, Ct_Model,Ct_Type,Ct_Abroad,Ct_Agency,PV_SN,IFNULL(Manufacture_Date,'') as Manufacture_Date FROM telranorTesterDB.telranorNonTDTbl WHERE Product_SN = '" + MySqlHelper.EscapeString(txbLoadNum.Text) + "' Limit 1"
+        Dim searchCmd As String = "SELECT Product_SN, Ct_Manufacture_Name, Ct_SN, Ct_Model,Ct_Type,Ct_Abroad,Ct_Agency,PV_SN,IFNULL(Manufacture_Date,'') as Manufacture_Date FROM " + NonCartridgeTbl + " WHERE Product_SN = '" + MySqlHelper.EscapeString(txbLoadNum.Text) + "' Limit 1"
         If DBQueryReader(searchCmd) Then
             txbPDSN.Text = sqlDataQuery(0)
             txbPDCP.Text = sqlDataQuery(1)

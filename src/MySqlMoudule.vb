@@ -21,9 +21,9 @@ Module MySqlMoudule
     ''' These start equal to CartridgeTbl, mainModelInfoDB and LdmCartridgeTbl. Because they are
     ''' Public variables, other code can point them at the TesterServerDB tables at run time.
     ''' </summary>
-    Public UseCartridgeTbl As String = "telranorTesterDB.telranorCartridgeTbl"
-    Public ApplyModelInfoDB As String = "telranorTesterDB.telranorModelInfoTbl"
-    Public UseLDMCartridgeTbl As String = "telranorTesterDB.telranorLDMTbl"
+    Public UseCartridgeTbl As String = CartridgeTbl
+    Public ApplyModelInfoDB As String = mainModelInfoDB
+    Public UseLDMCartridgeTbl As String = LdmCartridgeTbl
 
 
     ' DB 서버정보 기입 : ip, db명, db사용자, db비번
@@ -76,7 +76,7 @@ Module MySqlMoudule
             ' DBOpen's result is ignored here. If opening failed, ExecuteNonQuery throws and the
             ' catch below reports it.
             DBOpen()
-            sqlCmd.CommandText = "USE telranorOrderTestDB;"
+            sqlCmd.CommandText = "USE " & DataBaseName & ";"
             sqlCmd.Connection = sqlCon
             sqlCmd.ExecuteNonQuery()
             Return True
