@@ -643,16 +643,16 @@ FUNC_END:
             ' 0Q 기기의 경우 보기위해선은 SplitData(2) 이후 모든 값을 분리하여 순서대로 본다.
             If SplitData.Length = 7 Then
 
-                Dim UnitField As String = SplitData(2)
-                Dim UnitField_0 As String = SplitData(3)
-                Dim UnitField_1 As String = SplitData(4)
+                Dim ModelCodeValue As String = SplitData(2)
+                Dim ProductColorValue As String = SplitData(3)
+                Dim AfterOptValue As String = SplitData(4)
 
                 '타입
-                Dim ProductTypeValue As String = Mid(UnitField_1, 2, 1)
+                Dim ProductTypeValue As String = Mid(AfterOptValue, 2, 1)
                 '클래스
-                Dim ProductClassValue As String = Mid(UnitField_1, 1, 1)
+                Dim ProductClassValue As String = Mid(AfterOptValue, 1, 1)
                 '버전
-                Dim ProductVersionValue As String = Mid(UnitField_1, 3, 1)
+                Dim ProductVersionValue As String = Mid(AfterOptValue, 3, 1)
 
                 '파싱 진행
                 txbIfCode.Text = ProductCode
@@ -661,7 +661,7 @@ FUNC_END:
                 '모델 + 타입 + 시리얼번호(년, 월, 시리얼번호)
 
                 Dim AllSerialNum As String
-                AllSerialNum = UnitField & UnitField_0 & SerialNum & UnitField_1
+                AllSerialNum = ModelCodeValue & ProductColorValue & SerialNum & AfterOptValue
                 ' A 2-character code, 1-character colour, 10-digit serial and 3-character
                 ' class/type/version total 16. Only the total is checked, not each field.
                 If AllSerialNum.Length <> 16 Then
@@ -679,7 +679,7 @@ FUNC_END:
                 nudIfSerial.Text = Mid(SerialNum, 5, 6)
 
                 '모델명 같으면 표시 아니면 에러
-                If UnitField <> SelectedModelInfo.Code Then
+                If ModelCodeValue <> SelectedModelInfo.Code Then
                     LastResult = ErrorList.DataError
                     MsgBox(SelectedModelInfo.Name + " 제품군이 아닙니다.", MsgBoxStyle.Critical, FormName)
                     GoTo ERROR_END
@@ -695,7 +695,7 @@ FUNC_END:
                 End If
 
                 '색상
-                FindIndexValue = FindIndexMachingValue(comboBoxColor, UnitField_0)
+                FindIndexValue = FindIndexMachingValue(comboBoxColor, ProductColorValue)
                 If FindIndexValue <> -1 Then
                     comboBoxColor.SelectedIndex = FindIndexValue
                 Else

@@ -200,8 +200,8 @@ LoadEnd:
 
         tmpCmdMessage = "wrsinfo4"          'Function쓰기 명령어
 
-        cmdMessage = "[" & tmpCmdMessage & " " & CStr(SystemTime) & "," & CStr(HIFUTime) & "," & CStr(FHIFUTime) & "," & CStr(EHIFUTime) & "," &
-            CStr(RFTime) & "," & CStr(MCTime) & "," & CStr(EPTime) & "]" & vbCrLf
+        cmdMessage = "[" & tmpCmdMessage & " " & SystemTime & "," & HIFUTime & "," & FHIFUTime & "," & EHIFUTime & "," &
+            RFTime & "," & MCTime & "," & EPTime & "]" & vbCrLf
 
         If SendData(cmdMessage) = True Then         '전송
             Return ErrorList.SendError

@@ -305,8 +305,6 @@ Partial Public Class MainForm
     ''' the usage groups for the current SelectModeType.
     ''' </summary>
     Private Sub rdbDev_Click(sender As Object, e As EventArgs) Handles rdbUseTime.Click, rdbDev.Click
-        Dim handlingRadioButton As RadioButton
-        handlingRadioButton = sender
         If rdbDev.Checked Then
             Call Device_UseOn()
         ElseIf rdbUseTime.Checked Then

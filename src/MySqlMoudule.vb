@@ -119,8 +119,7 @@ Module MySqlMoudule
             sqlCmd.Connection = sqlCon
             ' The connection stays open after this call, and the next DBOpen reuses it. A NULL value
             ' gives an empty string.
-            Dim result As String = Convert.ToString(sqlCmd.ExecuteScalar())
-            Return result
+            Return Convert.ToString(sqlCmd.ExecuteScalar())
         Catch ex As Exception
             MsgBox("MySQL Command Error:" & vbCrLf & Err.Description)
             Return False

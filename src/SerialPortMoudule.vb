@@ -203,7 +203,7 @@ Module SerialPortMoudule
 
         Dim cmd, rx_value As String
         ' Eight slots, index 0 to 7.
-        Dim countOfValue(7) As String
+        Dim rx_values(7) As String
 
 
         Try
@@ -232,22 +232,22 @@ Module SerialPortMoudule
 
                     ' Slot 0 is never filled, so values sit in 1..7 and anything past the seventh
                     ' value is dropped. "[rdtemp 25,30]" gives slot 1 = "25" and slot 2 = "30".
-                    For i = 1 To (countOfValue.Length - 1)
+                    For i = 1 To (rx_values.Length - 1)
 
                         '콤마 포함 확인
                         If InStr(cmdMessage, ",") <> 0 Then
 
                             '콤마 제거 for문
-                            countOfValue(i) = Mid(cmdMessage, 1, InStr(cmdMessage, ",") - 1)
+                            rx_values(i) = Mid(cmdMessage, 1, InStr(cmdMessage, ",") - 1)
 
-                            'countOfValue(i) insert ex R02,58]
+                            'rx_values(i) insert ex R02,58]
                             cmdMessage = Mid(cmdMessage, InStr(cmdMessage, ",") + 1, Len(cmdMessage))
 
                         ElseIf InStr(cmdMessage, "]") <> 0 Then
 
                             ' The last value ends the loop, so the slots after it stay Nothing and
                             ' the joins below turn them into empty text.
-                            countOfValue(i) = Mid(cmdMessage, 1, InStr(cmdMessage, "]") - 1)
+                            rx_values(i) = Mid(cmdMessage, 1, InStr(cmdMessage, "]") - 1)
                             Exit For
 
                         Else
@@ -267,77 +267,77 @@ Module SerialPortMoudule
                         'Next = 요청 커맨드, Value = 응답 커맨드
                         '***Main Device***
                         Case "cartauth"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "cartmanu"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "ctmodel"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "carttype"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "cartsn"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "ctabroad"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "ctagency"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "cartfreq"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "ctpower"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "frontsen"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "rshotcnt"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "tshotcnt"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "mainauth"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "rdstconf"
-                            rx_value = countOfValue(1) & "," & countOfValue(2) & "," & countOfValue(3) & "," & countOfValue(4) & "," & countOfValue(5)
+                            rx_value = rx_values(1) & "," & rx_values(2) & "," & rx_values(3) & "," & rx_values(4) & "," & rx_values(5)
 
                             Return rx_value
 
                         Case "wrstconf"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
@@ -346,9 +346,9 @@ Module SerialPortMoudule
                             ' A model code of exactly two characters gets seven values; every
                             ' other model gets five.
                             If MainForm.SelectedModelInfo.Code.Length = 2 Then
-                                rx_value = countOfValue(1) & "," & countOfValue(2) & "," & countOfValue(3) & "," & countOfValue(4) & "," & countOfValue(5) & "," & countOfValue(6) & "," & countOfValue(7)
+                                rx_value = rx_values(1) & "," & rx_values(2) & "," & rx_values(3) & "," & rx_values(4) & "," & rx_values(5) & "," & rx_values(6) & "," & rx_values(7)
                             Else
-                                rx_value = countOfValue(1) & "," & countOfValue(2) & "," & countOfValue(3) & "," & countOfValue(4) & "," & countOfValue(5)
+                                rx_value = rx_values(1) & "," & rx_values(2) & "," & rx_values(3) & "," & rx_values(4) & "," & rx_values(5)
                             End If
 
                             Return rx_value
@@ -357,45 +357,45 @@ Module SerialPortMoudule
 
                             If MainForm.SelectedModelInfo.Code.Length = 2 Then
 
-                                rx_value = countOfValue(1) & "," & countOfValue(2) & "," & countOfValue(3) & "," & countOfValue(4) & "," & countOfValue(5) & "," & countOfValue(6) & "," & countOfValue(7)
+                                rx_value = rx_values(1) & "," & rx_values(2) & "," & rx_values(3) & "," & rx_values(4) & "," & rx_values(5) & "," & rx_values(6) & "," & rx_values(7)
                             Else
-                                rx_value = countOfValue(1) & "," & countOfValue(2) & "," & countOfValue(3) & "," & countOfValue(4) & "," & countOfValue(5)
+                                rx_value = rx_values(1) & "," & rx_values(2) & "," & rx_values(3) & "," & rx_values(4) & "," & rx_values(5)
                             End If
 
                             Return rx_value
 
                         Case "shotconf"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "rdstinfo"
-                            rx_value = countOfValue(1) & "," & countOfValue(2) & "," & countOfValue(3) & "," & countOfValue(4) & "," & countOfValue(5)
+                            rx_value = rx_values(1) & "," & rx_values(2) & "," & rx_values(3) & "," & rx_values(4) & "," & rx_values(5)
 
                             Return rx_value
 
                         Case "wrstinfo"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "rdsinfo4"
-                            rx_value = countOfValue(1) & "," & countOfValue(2) & "," & countOfValue(3) & "," & countOfValue(4) & "," & countOfValue(5) & "," & countOfValue(6) & "," & countOfValue(7)
+                            rx_value = rx_values(1) & "," & rx_values(2) & "," & rx_values(3) & "," & rx_values(4) & "," & rx_values(5) & "," & rx_values(6) & "," & rx_values(7)
 
                             Return rx_value
 
                         Case "rdsinfo5"
-                            rx_value = countOfValue(1) & "," & countOfValue(2) & "," & countOfValue(3) & "," & countOfValue(4) & "," & countOfValue(5)
+                            rx_value = rx_values(1) & "," & rx_values(2) & "," & rx_values(3) & "," & rx_values(4) & "," & rx_values(5)
 
                             Return rx_value
 
                         Case "wrsinfo4"
-                            rx_value = countOfValue(1) & "," & countOfValue(2) & "," & countOfValue(3) & "," & countOfValue(4) & "," & countOfValue(5)
+                            rx_value = rx_values(1) & "," & rx_values(2) & "," & rx_values(3) & "," & rx_values(4) & "," & rx_values(5)
 
                             Return rx_value
 
                         Case "deviceon"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
@@ -403,103 +403,103 @@ Module SerialPortMoudule
 
                             'MFT
                         Case "entermft"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "mftmode"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "runmc"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "runrf"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "runep"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "endmft"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                             'DB
                         Case "runhifu"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "dsfwver"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "rdbattlv"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "rdtemp"
-                            rx_value = countOfValue(1) & "," & countOfValue(2)
+                            rx_value = rx_values(1) & "," & rx_values(2)
 
                             Return rx_value
 
                         Case "resetinf"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "settdsn"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "settdcnf"
-                            rx_value = countOfValue(1) & "," & countOfValue(2)
+                            rx_value = rx_values(1) & "," & rx_values(2)
 
                             Return rx_value
 
                         Case "runled"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "setmotor"
-                            rx_value = countOfValue(1) & "," & countOfValue(2) & "," & countOfValue(3) & "," & countOfValue(4) & "," & countOfValue(5)
+                            rx_value = rx_values(1) & "," & rx_values(2) & "," & rx_values(3) & "," & rx_values(4) & "," & rx_values(5)
 
                             Return rx_value
 
                         Case "runbuzz"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "rdsinfo7"
-                            rx_value = countOfValue(1) & "," & countOfValue(2) & "," & countOfValue(3) & "," & countOfValue(4) & "," & countOfValue(5)
+                            rx_value = rx_values(1) & "," & rx_values(2) & "," & rx_values(3) & "," & rx_values(4) & "," & rx_values(5)
 
                             Return rx_value
 
                         Case "rdsinfo8"
-                            rx_value = countOfValue(1) & "," & countOfValue(2) & "," & countOfValue(3) & "," & countOfValue(4) & "," & countOfValue(5)
+                            rx_value = rx_values(1) & "," & rx_values(2) & "," & rx_values(3) & "," & rx_values(4) & "," & rx_values(5)
 
                             Return rx_value
 
                         Case "setldmsn"
-                            rx_value = countOfValue(1)
+                            rx_value = rx_values(1)
 
                             Return rx_value
 
                         Case "setldmcnf"
-                            rx_value = countOfValue(1) & "," & countOfValue(2) & "," & countOfValue(3) & "," & countOfValue(4) & "," & countOfValue(5) & "," & countOfValue(6)
+                            rx_value = rx_values(1) & "," & rx_values(2) & "," & rx_values(3) & "," & rx_values(4) & "," & rx_values(5) & "," & rx_values(6)
 
                             Return rx_value
 
