@@ -36,7 +36,7 @@ Partial Public Class MainForm
             ' Takes the last comma-separated field. Dividing by 1000 gives seconds, but assigning
             ' a Double to ULong rounds rather than truncates, so 1500 becomes 2. A negative value
             ' overflows ULong and ends in the Catch.
-            Value_temp = Val(Mid$(Func1, InStrRev(Func1, ",") + 1, Func1.Length)) / 1000
+            Value_temp = Val(Mid$(Func1, InStrRev(Func1, ",") + 1, Func1.Length)) / OneSecond
 
             ' Dropping the last field makes the next InStrRev read the field before it. With no
             ' comma the length here is -1, Mid$ throws, and the Catch reports it.
@@ -44,10 +44,10 @@ Partial Public Class MainForm
 
             ' Example: 90061 s gives 1 day, 1 h, 1 min, 1 s. The day count is not capped or
             ' padded.
-            day = CInt(Math.Truncate(Value_temp / 86400))
-            hour = CShort(Math.Truncate((Value_temp Mod 86400) / 3600))
-            minute = CShort(Math.Truncate((Value_temp Mod 3600) / 60))
-            second = CShort(Math.Truncate(Value_temp Mod 60))
+            day = CInt(Math.Truncate(Value_temp / OneDay))
+            hour = CShort(Math.Truncate((Value_temp Mod OneDay) / OneHour))
+            minute = CShort(Math.Truncate((Value_temp Mod OneHour) / OneMinute))
+            second = CShort(Math.Truncate(Value_temp Mod OneMinute))
 
             txbALEtDay.Text = day
 
@@ -57,12 +57,12 @@ Partial Public Class MainForm
             If second < 10 Then txbALEtSec.Text = "0" & second Else txbALEtSec.Text = second
 
             ' Func1 is not trimmed again, so this reads the field that was second-to-last.
-            Value_temp = Val(Mid$(Func1, InStrRev(Func1, ",") + 1, Func1.Length)) / 1000
+            Value_temp = Val(Mid$(Func1, InStrRev(Func1, ",") + 1, Func1.Length)) / OneSecond
 
-            day = CInt(Math.Truncate(Value_temp / 86400))
-            hour = CShort(Math.Truncate((Value_temp Mod 86400) / 3600))
-            minute = CShort(Math.Truncate((Value_temp Mod 3600) / 60))
-            second = CShort(Math.Truncate(Value_temp Mod 60))
+            day = CInt(Math.Truncate(Value_temp / OneDay))
+            hour = CShort(Math.Truncate((Value_temp Mod OneDay) / OneHour))
+            minute = CShort(Math.Truncate((Value_temp Mod OneHour) / OneMinute))
+            second = CShort(Math.Truncate(Value_temp Mod OneMinute))
 
             txbALFtDay.Text = day
 
@@ -81,12 +81,12 @@ Partial Public Class MainForm
             End If
 
             ' Only the last field of the runtime result is used.
-            Value_temp = Val(Mid$(Func3, InStrRev(Func3, ",") + 1, Func3.Length)) / 1000
+            Value_temp = Val(Mid$(Func3, InStrRev(Func3, ",") + 1, Func3.Length)) / OneSecond
 
-            day = CInt(Math.Truncate(Value_temp / 86400))
-            hour = CShort(Math.Truncate((Value_temp Mod 86400) / 3600))
-            minute = CShort(Math.Truncate((Value_temp Mod 3600) / 60))
-            second = CShort(Math.Truncate(Value_temp Mod 60))
+            day = CInt(Math.Truncate(Value_temp / OneDay))
+            hour = CShort(Math.Truncate((Value_temp Mod OneDay) / OneHour))
+            minute = CShort(Math.Truncate((Value_temp Mod OneHour) / OneMinute))
+            second = CShort(Math.Truncate(Value_temp Mod OneMinute))
 
             txbALCsDay.Text = day
 
@@ -155,15 +155,15 @@ ReadOK:
 
             ' The result needs at least three comma-separated fields. With fewer, InStr returns 0
             ' here or below, Mid$ gets length -1 and throws into the Catch.
-            Value_temp = Val(Mid$(Func2, 1, (InStr(Func2, ",")) - 1)) / 1000
+            Value_temp = Val(Mid$(Func2, 1, (InStr(Func2, ",")) - 1)) / OneSecond
 
             ' Removing the first field makes the next read take the second one.
             Func2 = Mid$(Func2, InStr(Func2, ",") + 1, Func2.Length)
 
-            day = CInt(Math.Truncate(Value_temp / 86400))
-            hour = CShort(Math.Truncate((Value_temp Mod 86400) / 3600))
-            minute = CShort(Math.Truncate((Value_temp Mod 3600) / 60))
-            second = CShort(Math.Truncate(Value_temp Mod 60))
+            day = CInt(Math.Truncate(Value_temp / OneDay))
+            hour = CShort(Math.Truncate((Value_temp Mod OneDay) / OneHour))
+            minute = CShort(Math.Truncate((Value_temp Mod OneHour) / OneMinute))
+            second = CShort(Math.Truncate(Value_temp Mod OneMinute))
 
             txbALLtDay.Text = day
 
@@ -171,12 +171,12 @@ ReadOK:
             If minute < 10 Then txbALLtMin.Text = "0" & minute Else txbALLtMin.Text = minute
             If second < 10 Then txbALLtSec.Text = "0" & second Else txbALLtSec.Text = second
 
-            Value_temp = Val(Mid$(Func2, 1, (InStr(Func2, ",")) - 1)) / 1000
+            Value_temp = Val(Mid$(Func2, 1, (InStr(Func2, ",")) - 1)) / OneSecond
 
-            day = CInt(Math.Truncate(Value_temp / 86400))
-            hour = CShort(Math.Truncate((Value_temp Mod 86400) / 3600))
-            minute = CShort(Math.Truncate((Value_temp Mod 3600) / 60))
-            second = CShort(Math.Truncate(Value_temp Mod 60))
+            day = CInt(Math.Truncate(Value_temp / OneDay))
+            hour = CShort(Math.Truncate((Value_temp Mod OneDay) / OneHour))
+            minute = CShort(Math.Truncate((Value_temp Mod OneHour) / OneMinute))
+            second = CShort(Math.Truncate(Value_temp Mod OneMinute))
 
             txbALBtDay.Text = day
 
@@ -329,7 +329,7 @@ ReadOK:
 
         ' The input length picks the lookup: 10 characters searches cartridges by PV_SN, and 12 or
         ' 16 searches products. Any other length is rejected.
-        If txbLoadNum.Text.Length = 10 Then
+        If txbLoadNum.Text.Length = TDLength Then
             Dim TDComplete As Boolean
             DataType = True 'TD SearchValue 
 
@@ -340,7 +340,7 @@ ReadOK:
             If TDComplete = False Then
                 NonTD_Search()
             End If
-        ElseIf txbLoadNum.Text.Length = 12 Or txbLoadNum.Text.Length = 16 Then
+        ElseIf txbLoadNum.Text.Length = OldProdLength Or txbLoadNum.Text.Length = NewProdLength Then
             Dim ProductComplete As Boolean
             DataType = False
 

@@ -344,7 +344,7 @@ ErrorHandler:
 
                 GoTo ErrorHandler
 
-            ElseIf ReadData.Length <> 10 Then
+            ElseIf ReadData.Length <> TDNameSize Then
                 Errcode = ErrorList.DataError
 
                 GoTo ErrorHandler
@@ -381,7 +381,7 @@ ErrorHandler:
             MsgBox("빈 칸이 존재합니다.", vbExclamation, FormName)
             TDWriteStart = True
             Exit Function
-        ElseIf txbTDSerial.Text.Length <> 10 Then
+        ElseIf txbTDSerial.Text.Length <> TDNameSize Then
             MsgBox("TD 규격에 맞지 않는 데이터 입니다.(10자)", vbExclamation, FormName)
             TDWriteStart = True
             Exit Function

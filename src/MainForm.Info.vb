@@ -102,7 +102,7 @@ Partial Public Class MainForm
                 LastResult = ErrorList.DataError
                 GoTo ERROR_END
             Else
-                If SerialNumValue.Length <> 6 Then
+                If SerialNumValue.Length <> WriteSerialLength Then
                     LastResult = ErrorList.DataError 'The setting Serial number length abnormal
                     GoTo ERROR_END
                 End If
@@ -393,7 +393,7 @@ FUNC_END:
         Next
 
         '비정상 인자에 대한 예외처리
-        If SerialNum.Length = 6 Then
+        If SerialNum.Length = WriteSerialLength Then
             Return SerialNum
         Else
             Return "FAIL"
@@ -553,7 +553,7 @@ FUNC_END:
             AllSerialNum = OffSetNum & ProductTypeValue & ReceivedMsg
             ' 12 is one offset digit, one type digit and the 10-digit year/month/serial. Any other
             ' length stops with -5 before the fields are filled.
-            If AllSerialNum.Length <> 12 Then
+            If AllSerialNum.Length <> OldSerialParsingLength Then
                 LastResult = ErrorList.DataError
                 GoTo ERROR_END
             End If
@@ -664,7 +664,7 @@ FUNC_END:
                 AllSerialNum = ModelCodeValue & ProductColorValue & SerialNum & AfterOptValue
                 ' A 2-character code, 1-character colour, 10-digit serial and 3-character
                 ' class/type/version total 16. Only the total is checked, not each field.
-                If AllSerialNum.Length <> 16 Then
+                If AllSerialNum.Length <> NewSerialParsingLength Then
                     LastResult = ErrorList.DataError
                     GoTo ERROR_END
                 End If
@@ -743,7 +743,7 @@ FUNC_END:
                 ' 12 is the 2-character model/type code plus the 10-digit serial. Only the first
                 ' character of the code is compared as the model.
                 AllSerialNum = StandMaxCode & SerialNum
-                If AllSerialNum.Length <> 12 Then
+                If AllSerialNum.Length <> OldSerialParsingLength Then
                     LastResult = ErrorList.DataError
                     GoTo ERROR_END
                 End If
@@ -914,7 +914,7 @@ FUNC_END:
             Dim ReceivedMsg As String = SerialPortMoudule.PollingReceiveData(1500)
             ' The TD serial must be exactly 10 characters. Any other length, including an empty
             ' reply, is ReceiveError.
-            If ReceivedMsg.Length = 10 Then
+            If ReceivedMsg.Length = TDNameSize Then
                 Return ReceivedMsg
             Else
                 Return Str(ErrorList.ReceiveError)

@@ -27,7 +27,7 @@ Partial Public Class MainForm
             Dim LondSystemTime As ULong
 
             'Convert Long형을 이용해서 숫자가 아닌 문자입력과 아스키코드를 숫자로 변환(양수에 0)
-            LondSystemTime = CULng(Val(Mid(strTestAll, 1, InStr(strTestAll, ",", CompareMethod.Binary) - 1)) / 1000)      'ms->s로 환산및 Ulong형 변환
+            LondSystemTime = CULng(Val(Mid(strTestAll, 1, InStr(strTestAll, ",", CompareMethod.Binary) - 1)) / OneSecond)      'ms->s로 환산및 Ulong형 변환
 
             Dim IntDay As Integer                     'Integer형 변수(변환하기 위해)
             Dim ShortHour As Short
@@ -36,10 +36,10 @@ Partial Public Class MainForm
 
             ' For example, 90061 s gives 1 day. 3661 s remain, which is 1 hour, then 61 s, which
             ' is 1 minute, then 1 second.
-            IntDay = LondSystemTime \ 86400                         '나눗셈 후 소숫점이 나오는 문제로 \연산대입
-            ShortHour = Convert.ToInt16(Math.Truncate((LondSystemTime Mod 86400) / 3600))
-            ShortMin = Convert.ToInt16(Math.Truncate((LondSystemTime Mod 3600) / 60))
-            ShortSec = Convert.ToInt16(Math.Truncate((LondSystemTime Mod 60)))
+            IntDay = LondSystemTime \ OneDay                         '나눗셈 후 소숫점이 나오는 문제로 \연산대입
+            ShortHour = Convert.ToInt16(Math.Truncate((LondSystemTime Mod OneDay) / OneHour))
+            ShortMin = Convert.ToInt16(Math.Truncate((LondSystemTime Mod OneHour) / OneMinute))
+            ShortSec = Convert.ToInt16(Math.Truncate((LondSystemTime Mod OneMinute)))
 
             txbMxAllDay.Text = IntDay
             ' Values under ten get a leading zero so that hours, minutes and seconds always show
@@ -330,7 +330,7 @@ LoadEnd:
             strTestAll = Mid(strTestAll, InStr(strTestAll, ",", CompareMethod.Binary) + 1, strTestAll.Length)
 
             'Convert Long형을 이용해서 숫자가 아닌 문자입력과 아스키코드를 숫자로 변환(양수에 0)
-            LongFHIFUtime = CULng(Val(Mid(strTestAll, 1, InStr(strTestAll, ",", CompareMethod.Binary) - 1)) / 1000)      'ms->s로 환산및 Ulong형 변환
+            LongFHIFUtime = CULng(Val(Mid(strTestAll, 1, InStr(strTestAll, ",", CompareMethod.Binary) - 1)) / OneSecond)      'ms->s로 환산및 Ulong형 변환
             ' Removes field 3, so the Ey boxes below read field 4.
             strTestAll = Mid(strTestAll, InStr(strTestAll, ",", CompareMethod.Binary) + 1, strTestAll.Length)       '문자열(String) 자르기(FHIFU부분 자르기)
 
@@ -340,10 +340,10 @@ LoadEnd:
             Dim ShortSec As Short
 
 
-            IntDay = LongFHIFUtime \ 86400                         '나눗셈후 소숫점이 나오는 문제로 \연산대입
-            ShortHour = Convert.ToInt16(Math.Truncate((LongFHIFUtime Mod 86400) / 3600))
-            ShortMin = Convert.ToInt16(Math.Truncate((LongFHIFUtime Mod 3600) / 60))
-            ShortSec = Convert.ToInt16(Math.Truncate((LongFHIFUtime Mod 60)))
+            IntDay = LongFHIFUtime \ OneDay                         '나눗셈후 소숫점이 나오는 문제로 \연산대입
+            ShortHour = Convert.ToInt16(Math.Truncate((LongFHIFUtime Mod OneDay) / OneHour))
+            ShortMin = Convert.ToInt16(Math.Truncate((LongFHIFUtime Mod OneHour) / OneMinute))
+            ShortSec = Convert.ToInt16(Math.Truncate((LongFHIFUtime Mod OneMinute)))
 
             txbMxFcDay.Text = IntDay            '배열값 해당번째에 초기화된 문자열값 대입
             If ShortHour < 10 Then
@@ -363,12 +363,12 @@ LoadEnd:
             End If
 
             'Convert Long형을 이용해서 숫자가 아닌 문자입력과 아스키코드를 숫자로 변환(양수에 0)
-            LondSystemTimePass = CULng(Val(Mid(strTestAll, 1, InStr(strTestAll, ",", CompareMethod.Binary) - 1)) / 1000)      'ms->s로 환산및 Ulong형 변환
+            LondSystemTimePass = CULng(Val(Mid(strTestAll, 1, InStr(strTestAll, ",", CompareMethod.Binary) - 1)) / OneSecond)      'ms->s로 환산및 Ulong형 변환
 
-            IntDay = LondSystemTimePass \ 86400                         '나눗셈 후 소숫점이 나오는 문제로 \연산대입
-            ShortHour = Convert.ToInt16(Math.Truncate((LondSystemTimePass Mod 86400) / 3600))
-            ShortMin = Convert.ToInt16(Math.Truncate((LondSystemTimePass Mod 3600) / 60))
-            ShortSec = Convert.ToInt16(Math.Truncate((LondSystemTimePass Mod 60)))
+            IntDay = LondSystemTimePass \ OneDay                         '나눗셈 후 소숫점이 나오는 문제로 \연산대입
+            ShortHour = Convert.ToInt16(Math.Truncate((LondSystemTimePass Mod OneDay) / OneHour))
+            ShortMin = Convert.ToInt16(Math.Truncate((LondSystemTimePass Mod OneHour) / OneMinute))
+            ShortSec = Convert.ToInt16(Math.Truncate((LondSystemTimePass Mod OneMinute)))
 
             txbMxEyDay.Text = IntDay
             If ShortHour < 10 Then
@@ -458,7 +458,7 @@ LoadEnd:
             strTestAll = Mid(strTestAll, InStr(strTestAll, ",", CompareMethod.Binary) + 1, strTestAll.Length)
 
             'Convert Long형을 이용해서 숫자가 아닌 문자입력과 아스키코드를 숫자로 변환(양수에 0)
-            LondSystemTimePass = CULng(Val(Mid(strTestAll, 1, InStr(strTestAll, ",", CompareMethod.Binary) - 1)) / 1000)      'ms->s로 환산및 Ulong형 변환
+            LondSystemTimePass = CULng(Val(Mid(strTestAll, 1, InStr(strTestAll, ",", CompareMethod.Binary) - 1)) / OneSecond)      'ms->s로 환산및 Ulong형 변환
             ' Removes field 5, so the Du time below reads field 6.
             strTestAll = Mid(strTestAll, InStr(strTestAll, ",", CompareMethod.Binary) + 1, strTestAll.Length)       '문자열(String) 자르기(Treat Time부분 자르기)
 
@@ -468,10 +468,10 @@ LoadEnd:
             Dim ShortSec As Short
 
 
-            IntDay = LondSystemTimePass \ 86400                         '나눗셈 후 소숫점이 나오는 문제로 \연산대입
-            ShortHour = Convert.ToInt16(Math.Truncate((LondSystemTimePass Mod 86400) / 3600))
-            ShortMin = Convert.ToInt16(Math.Truncate((LondSystemTimePass Mod 3600) / 60))
-            ShortSec = Convert.ToInt16(Math.Truncate((LondSystemTimePass Mod 60)))
+            IntDay = LondSystemTimePass \ OneDay                         '나눗셈 후 소숫점이 나오는 문제로 \연산대입
+            ShortHour = Convert.ToInt16(Math.Truncate((LondSystemTimePass Mod OneDay) / OneHour))
+            ShortMin = Convert.ToInt16(Math.Truncate((LondSystemTimePass Mod OneHour) / OneMinute))
+            ShortSec = Convert.ToInt16(Math.Truncate((LondSystemTimePass Mod OneMinute)))
 
             txbMxTuDay.Text = IntDay            '배열값 해당번째에 초기화된 문자열값 대입
             If ShortHour < 10 Then
@@ -492,15 +492,15 @@ LoadEnd:
 
 
             '2번째 Time
-            LongEyetime = CULng(Val(Mid(strTestAll, 1, InStr(strTestAll, ",", CompareMethod.Binary) - 1)) / 1000)      'ms->s로 환산및 Ulong형 변환
+            LongEyetime = CULng(Val(Mid(strTestAll, 1, InStr(strTestAll, ",", CompareMethod.Binary) - 1)) / OneSecond)      'ms->s로 환산및 Ulong형 변환
             ' Removes field 6, so only field 7 is left. The last field has no trailing comma.
             strTestAll = Mid(strTestAll, InStr(strTestAll, ",", CompareMethod.Binary) + 1, strTestAll.Length)       '문자열(String) 자르기(Treat Time부분 자르기)
 
 
-            IntDay = LongEyetime \ 86400                         '나눗셈후 소숫점이 나오는 문제로 \연산대입
-            ShortHour = Convert.ToInt16(Math.Truncate((LongEyetime Mod 86400) / 3600))
-            ShortMin = Convert.ToInt16(Math.Truncate((LongEyetime Mod 3600) / 60))
-            ShortSec = Convert.ToInt16(Math.Truncate((LongEyetime Mod 60)))
+            IntDay = LongEyetime \ OneDay                         '나눗셈후 소숫점이 나오는 문제로 \연산대입
+            ShortHour = Convert.ToInt16(Math.Truncate((LongEyetime Mod OneDay) / OneHour))
+            ShortMin = Convert.ToInt16(Math.Truncate((LongEyetime Mod OneHour) / OneMinute))
+            ShortSec = Convert.ToInt16(Math.Truncate((LongEyetime Mod OneMinute)))
 
 
             txbMxDuDay.Text = IntDay            '배열값 해당번째에 초기화된 문자열값 대입
@@ -522,13 +522,13 @@ LoadEnd:
 
             '3번째 Time
 
-            LongEyetime = CULng(Val(strTestAll) / 1000)      'ms->s로 환산및 Ulong형 변환
+            LongEyetime = CULng(Val(strTestAll) / OneSecond)      'ms->s로 환산및 Ulong형 변환
 
 
-            IntDay = LongEyetime \ 86400                         '나눗셈 후 소숫점이 나오는 문제로 \연산대입
-            ShortHour = Convert.ToInt16(Math.Truncate((LongEyetime Mod 86400) / 3600))
-            ShortMin = Convert.ToInt16(Math.Truncate((LongEyetime Mod 3600) / 60))
-            ShortSec = Convert.ToInt16(Math.Truncate((LongEyetime Mod 60)))
+            IntDay = LongEyetime \ OneDay                         '나눗셈 후 소숫점이 나오는 문제로 \연산대입
+            ShortHour = Convert.ToInt16(Math.Truncate((LongEyetime Mod OneDay) / OneHour))
+            ShortMin = Convert.ToInt16(Math.Truncate((LongEyetime Mod OneHour) / OneMinute))
+            ShortSec = Convert.ToInt16(Math.Truncate((LongEyetime Mod OneMinute)))
 
             txbMxCuDay.Text = IntDay            '배열값 해당번째에 초기화된 문자열값 대입
             If ShortHour < 10 Then
@@ -618,17 +618,17 @@ LoadEnd:
             Dim LondSystemTime As ULong
 
             'Convert Long형을 이용해서 숫자가 아닌 문자입력과 아스키코드를 숫자로 변환(양수에 0)
-            LondSystemTime = CULng(Val(Mid(strTestAll, 1, InStr(strTestAll, ",", CompareMethod.Binary) - 1)) / 1000)      'ms->s로 환산및 Ulong형 변환
+            LondSystemTime = CULng(Val(Mid(strTestAll, 1, InStr(strTestAll, ",", CompareMethod.Binary) - 1)) / OneSecond)      'ms->s로 환산및 Ulong형 변환
 
             Dim IntDay As Integer                     'Integer형 변수(변환하기 위해)
             Dim ShortHour As Short
             Dim ShortMin As Short
             Dim ShortSec As Short
 
-            IntDay = LondSystemTime \ 86400                         '나눗셈 후 소숫점이 나오는 문제로 \연산대입
-            ShortHour = Convert.ToInt16(Math.Truncate((LondSystemTime Mod 86400) / 3600))
-            ShortMin = Convert.ToInt16(Math.Truncate((LondSystemTime Mod 3600) / 60))
-            ShortSec = Convert.ToInt16(Math.Truncate((LondSystemTime Mod 60)))
+            IntDay = LondSystemTime \ OneDay                         '나눗셈 후 소숫점이 나오는 문제로 \연산대입
+            ShortHour = Convert.ToInt16(Math.Truncate((LondSystemTime Mod OneDay) / OneHour))
+            ShortMin = Convert.ToInt16(Math.Truncate((LondSystemTime Mod OneHour) / OneMinute))
+            ShortSec = Convert.ToInt16(Math.Truncate((LondSystemTime Mod OneMinute)))
 
             txbALAllDay.Text = IntDay
             If ShortHour < 10 Then
@@ -648,12 +648,12 @@ LoadEnd:
             End If
 
 
-            LondSystemTime = CULng(Val(Mid(strTestAll, 1, InStr(strTestAll, ",", CompareMethod.Binary) - 1)) / 1000)      'ms->s로 환산및 Ulong형 변환
+            LondSystemTime = CULng(Val(Mid(strTestAll, 1, InStr(strTestAll, ",", CompareMethod.Binary) - 1)) / OneSecond)      'ms->s로 환산및 Ulong형 변환
 
-            IntDay = LondSystemTime \ 86400                         '나눗셈 후 소숫점이 나오는 문제로 \연산대입
-            ShortHour = Convert.ToInt16(Math.Truncate((LondSystemTime Mod 86400) / 3600))
-            ShortMin = Convert.ToInt16(Math.Truncate((LondSystemTime Mod 3600) / 60))
-            ShortSec = Convert.ToInt16(Math.Truncate((LondSystemTime Mod 60)))
+            IntDay = LondSystemTime \ OneDay                         '나눗셈 후 소숫점이 나오는 문제로 \연산대입
+            ShortHour = Convert.ToInt16(Math.Truncate((LondSystemTime Mod OneDay) / OneHour))
+            ShortMin = Convert.ToInt16(Math.Truncate((LondSystemTime Mod OneHour) / OneMinute))
+            ShortSec = Convert.ToInt16(Math.Truncate((LondSystemTime Mod OneMinute)))
 
             strTestAll = ShotErrSearch()   'Shot과 Err 측정function 실행
 

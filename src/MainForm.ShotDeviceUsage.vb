@@ -494,13 +494,13 @@ QuitPart:
             ' The device reports milliseconds. The division yields a Double that is rounded, not
             ' truncated, when stored back in the ULong, so 1500 ms becomes 2 s. Example: 90061000
             ' ms is 90061 s, shown as 1 day 01:01:01.
-            totalMls = totalMls / 1000
-            Dim totalDay As Integer = (totalMls \ 86400)
+            totalMls = totalMls / OneSecond
+            Dim totalDay As Integer = (totalMls \ OneDay)
             ' Hour, minute and second stay within 23, 59 and 59, so Int16 holds them. Values below
             ' 10 get a leading zero for display.
-            Dim totalHour As Int16 = Convert.ToInt16(Math.Truncate((totalMls Mod 86400) / 3600))
-            Dim totalMin As Int16 = Convert.ToInt16(Math.Truncate((totalMls Mod 3600) / 60))
-            Dim totalSec As Int16 = Convert.ToInt16(Math.Truncate(totalMls Mod 60))
+            Dim totalHour As Int16 = Convert.ToInt16(Math.Truncate((totalMls Mod OneDay) / OneHour))
+            Dim totalMin As Int16 = Convert.ToInt16(Math.Truncate((totalMls Mod OneHour) / OneMinute))
+            Dim totalSec As Int16 = Convert.ToInt16(Math.Truncate(totalMls Mod OneMinute))
 
             txbDuFullDay.Text = totalDay
 
@@ -525,11 +525,11 @@ QuitPart:
             totalMls = Val(Mid(ReceivedData, 1, InStr(ReceivedData, ",") - 1))
             ReceivedData = Mid(ReceivedData, InStr(ReceivedData, ",") + 1, ReceivedData.Length)
 
-            totalMls = totalMls / 1000
-            totalDay = (totalMls \ 86400)
-            totalHour = Convert.ToInt16(Math.Truncate((totalMls Mod 86400) / 3600))
-            totalMin = Convert.ToInt16(Math.Truncate((totalMls Mod 3600) / 60))
-            totalSec = Convert.ToInt16(Math.Truncate(totalMls Mod 60))
+            totalMls = totalMls / OneSecond
+            totalDay = (totalMls \ OneDay)
+            totalHour = Convert.ToInt16(Math.Truncate((totalMls Mod OneDay) / OneHour))
+            totalMin = Convert.ToInt16(Math.Truncate((totalMls Mod OneHour) / OneMinute))
+            totalSec = Convert.ToInt16(Math.Truncate(totalMls Mod OneMinute))
 
             txbDuReadyDay.Text = totalDay
 
@@ -691,7 +691,7 @@ QuitPart:
         ' This is the inverse of the read-out: 1 day 01:01:01 is 86400 + 3600 + 60 + 1 = 90061 s,
         ' sent as 90061000. The Long literals make the products Long rather than Integer.
         totalMls = totalDay * 86400L + totalHour * 3600L + totalMin * 60L + totalSec
-        totalMls = totalMls * 1000
+        totalMls = totalMls * OneSecond
 
         Dim ReadyMls As ULong
 
@@ -701,7 +701,7 @@ QuitPart:
         Dim readySec As Integer = Val(txbDuReadySec.Text)
 
         ReadyMls = readyDay * 86400L + readyHour * 3600L + readyMin * 60L + readySec
-        ReadyMls = ReadyMls * 1000
+        ReadyMls = ReadyMls * OneSecond
 
         Dim Face As String = txbDuFace.Text.Trim
         Dim Eye As String = txbDuEye.Text.Trim
